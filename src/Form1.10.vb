@@ -203,13 +203,13 @@ Partial Public Class Form1
                         ' Only the base name is kept. Originals that share a base name, such as
                         ' a.jpg and a.png, or files from different folders, map to the same output
                         ' path.
-                        Filepath1 = Environment.GetFolderPath(Environment.SpecialFolder.Desktop) & "\" & Filename1 & Filethumbnail1
+                        Filepath1 = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.Desktop), Filename1 & Filethumbnail1)
                     ElseIf RadioButtonE2b.Checked = True Then
-                        Filepath1 = ElseBoxE1.Text & "\" & Filename1 & Filethumbnail1
+                        Filepath1 = Path.Combine(ElseBoxE1.Text, Filename1 & Filethumbnail1)
                     ElseIf RadioButtonE2c.Checked = True Then
                         ' For example, photo.jpg with suffix "_wm" and PNG output becomes
                         ' photo_wm.png in the same folder as the original.
-                        Filepath1 = FileElse & "\" & Filename1 & SuffixBoxE1.Text & Filethumbnail1
+                        Filepath1 = Path.Combine(FileElse, Filename1 & SuffixBoxE1.Text & Filethumbnail1)
                     End If
 
                     Try

@@ -200,11 +200,11 @@ Partial Public Class Form1
                     ' Despite its name, outdir holds the full output file path, built from
                     ' whichever destination radio button is checked.
                     Dim outdir As String = Nothing
-                    If Me.RadioButtonA2a.Checked = True Then outdir = Environment.GetFolderPath(Environment.SpecialFolder.Desktop) & "\" & newfname & newext
-                    If Me.RadioButtonA2b.Checked = True Then outdir = Me.ElseBoxA1.Text & "\" & newfname & newext
+                    If Me.RadioButtonA2a.Checked = True Then outdir = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.Desktop), newfname & newext)
+                    If Me.RadioButtonA2b.Checked = True Then outdir = Path.Combine(Me.ElseBoxA1.Text, newfname & newext)
                     ' Example: C:\pics\a.png with suffix "_s" and JPEG format becomes
                     ' C:\pics\a_s.jpg. Desktop and folder outputs keep the bare name.
-                    If Me.RadioButtonA2c.Checked = True Then outdir = indir & "\" & newfname & Me.SuffixBoxA1.Text & newext
+                    If Me.RadioButtonA2c.Checked = True Then outdir = Path.Combine(indir, newfname & Me.SuffixBoxA1.Text & newext)
                     ' Any load, effect or save failure is swallowed per file. That file is simply
                     ' not counted, and the loop moves on.
                     Try
@@ -487,9 +487,9 @@ Partial Public Class Form1
                         Exit Sub
                     End If
                     Dim outdir As String = Nothing
-                    If Me.RadioButtonB2a.Checked = True Then outdir = Environment.GetFolderPath(Environment.SpecialFolder.Desktop) & "\" & newfname & newext
-                    If Me.RadioButtonB2b.Checked = True Then outdir = Me.ElseBoxB1.Text & "\" & newfname & newext
-                    If Me.RadioButtonB2c.Checked = True Then outdir = indir & "\" & newfname & Me.SuffixBoxB1.Text & newext
+                    If Me.RadioButtonB2a.Checked = True Then outdir = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.Desktop), newfname & newext)
+                    If Me.RadioButtonB2b.Checked = True Then outdir = Path.Combine(Me.ElseBoxB1.Text, newfname & newext)
+                    If Me.RadioButtonB2c.Checked = True Then outdir = Path.Combine(indir, newfname & Me.SuffixBoxB1.Text & newext)
                     Try
                         'modify image...
                         Dim img As System.Drawing.Image = Nothing

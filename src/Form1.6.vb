@@ -421,8 +421,7 @@ Partial Public Class Form1
             myFNameC = FileBoxC1.Text
             myFPathC = System.IO.Path.GetFullPath(FileBoxC1.Text)
 
-            ' Only imgC is reloaded here. imgC0, and so the dimension labels, are not set by this
-            ' handler.
+            imgC0 = Bitmap.FromFile(myFNameC)
             imgC = Bitmap.FromFile(myFNameC)
 
             LabelC3.Text = "Original sample image: " & Bitmap.FromFile(myFNameC).Width & " x " & Bitmap.FromFile(myFNameC).Height

@@ -62,15 +62,15 @@ Partial Public Class Form1
                         ' The output name is the original base name with the chosen extension. Two
                         ' dropped files with the same base name go to the same target, and the
                         ' later one is written over the earlier.
-                        NewFilePath = Environment.GetFolderPath(Environment.SpecialFolder.Desktop) + "\" + FnameY + FNameX
+                        NewFilePath = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.Desktop), FnameY + FNameX)
 
                     ElseIf RadioButtonC2b.Checked = True Then
-                        NewFilePath = ElseBoxA1.Text + "\" + FnameY + FNameX
+                        NewFilePath = Path.Combine(ElseBoxC1.Text, FnameY + FNameX)
 
                     ElseIf RadioButtonC2c.Checked = True Then
                         ' The suffix sits between the base name and the extension, so "photo" with
                         ' "_s" and PNG gives "photo_s.png" in the original's folder.
-                        NewFilePath = PathF + "\" + FnameY + SuffixBoxC1.Text + FNameX
+                        NewFilePath = Path.Combine(PathF, FnameY + SuffixBoxC1.Text + FNameX)
 
                     End If
 

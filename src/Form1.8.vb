@@ -257,13 +257,13 @@ Partial Public Class Form1
                     If RadioButtonD2a.Checked = True Then
                         ' The target keeps only the base name, so dropped files with the same base
                         ' name map to the same target path.
-                        TargetD = System.Environment.GetFolderPath(Environment.SpecialFolder.Desktop) & "\" & FNameD & SuffixD
+                        TargetD = Path.Combine(System.Environment.GetFolderPath(Environment.SpecialFolder.Desktop), FNameD & SuffixD)
                     ElseIf RadioButtonD2b.Checked = True Then
-                        TargetD = ElseBoxD1.Text & "\" & FNameD & SuffixD
+                        TargetD = Path.Combine(ElseBoxD1.Text, FNameD & SuffixD)
                     ElseIf RadioButtonD2c.Checked = True Then
                         ' For example, C:\pics\photo.jpg with suffix "_b" and PNG output gives
                         ' C:\pics\photo_b.png.
-                        TargetD = SourceD & "\" & FNameD & SuffixBoxD1.Text & SuffixD
+                        TargetD = Path.Combine(SourceD, FNameD & SuffixBoxD1.Text & SuffixD)
                     End If
 
                     Try

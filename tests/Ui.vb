@@ -79,6 +79,49 @@ Module Ui
         Return shown
     End Function
 
+    ''' <summary>A FileDrop of these paths, as a drop box receives it.</summary>
+    Public Function Dropped(ParamArray paths() As String) As DragEventArgs
+        Return New DragEventArgs(New DataObject(DataFormats.FileDrop, paths), 0, 0, 0, DragDropEffects.Copy, DragDropEffects.None)
+    End Function
+
+    ''' <summary>
+    ''' Ticks the tab's ready timer, lets the paths enter the tab's drop box and drops them there.
+    ''' Returns the messages shown, or Nothing when the drop box refuses them.
+    ''' </summary>
+    Public Function Drop(tab As String, ParamArray paths() As String) As List(Of String)
+        Raise(Main, "Timer" & tab & "2_Tick")
+        Dim entering As DragEventArgs = Dropped(paths)
+        Raise(Main, "DropBox" & tab & "1_DragEnter", entering)
+        If entering.Effect <> DragDropEffects.Copy Then Return Nothing
+        Return Answering(Sub() Raise(Main, "DropBox" & tab & "1_DragDrop", Dropped(paths)))
+    End Function
+
+    ''' <summary>
+    ''' Makes a new folder holding what a user might drop: a 40 x 30 red PNG, a 20 x 10 blue BMP, a
+    ''' text file and a folder. Returns their paths in that order.
+    ''' </summary>
+    Public Function DropFiles() As String()
+        Dim folder As String = Path.Combine(Root, Guid.NewGuid().ToString("N"))
+        Dim paths As String() = {Path.Combine(folder, "red.png"), Path.Combine(folder, "blue.bmp"), Path.Combine(folder, "notes.txt"), Path.Combine(folder, "more")}
+        Directory.CreateDirectory(paths(3))
+        Using red As New Bitmap(40, 30), blue As New Bitmap(20, 10)
+            Graphics.FromImage(red).Clear(Color.Red)
+            Graphics.FromImage(blue).Clear(Color.Blue)
+            red.Save(paths(0), Imaging.ImageFormat.Png)
+            blue.Save(paths(1), Imaging.ImageFormat.Bmp)
+        End Using
+        File.WriteAllText(paths(2), "not a picture")
+        Return paths
+    End Function
+
+    ''' <summary>Opens a saved picture after checking that it is there in the given format.</summary>
+    Public Function Saved(file As String, format As Imaging.ImageFormat) As Bitmap
+        Assert.True(IO.File.Exists(file), file)
+        Dim picture As New Bitmap(file)
+        Assert.Equal(format.Guid, picture.RawFormat.Guid)
+        Return picture
+    End Function
+
     ''' <summary>Makes the settings folder as Form1_Load does, then runs CreateSettings and ReadSettings.</summary>
     Public Sub Settle()
         Directory.CreateDirectory(SettingsFolder)
