@@ -140,6 +140,8 @@ Public Class TabTests
     Public Sub TabEWatermarksTheSampleAndTheDroppedPicturesIntoAnotherFolder()
         Run(Sub()
                 Dim files As String() = DropFiles()
+                If Main.ComboBoxE4.Items.Count = 0 Then Main.ComboBoxE4.Items.Add("- Watermark font -")
+                Main.ComboBoxE4.SelectedIndex = 0
                 Main.ComboBoxE1.SelectedIndex = 2
                 Main.ComboBoxE5.Text = "20"
                 Main.TrackBarE1.Value = 100
