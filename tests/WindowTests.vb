@@ -123,6 +123,15 @@ Public Class WindowTests
     End Sub
 
     <Fact>
+    Public Sub WebLinksAskBeforeOpening()
+        Run(Sub()
+                set001 = "0"
+                Dim shown As List(Of String) = Answering(Sub() Main.UsersGuideToolStripMenuItem.PerformClick())
+                Assert.Equal({"Access developer's web site?"}, shown)
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub MovingTheWindowIsSavedAndStartBringsInTheTabs()
         Run(Sub()
                 Settle()
