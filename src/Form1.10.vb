@@ -170,9 +170,9 @@ Partial Public Class Form1
             info1 = New System.IO.FileInfo(aryFiles(iii))
             ' Dropped folders are skipped, not searched for images.
             If (info1.Attributes And System.IO.FileAttributes.Directory) <> System.IO.FileAttributes.Directory Then
-                ' Only these exact lowercase extensions are processed. Other files are skipped
-                ' without being counted.
-                If (info1.Extension = ".bmp") Or (info1.Extension = ".jpg") Or (info1.Extension = ".jpeg") Or (info1.Extension = ".png") Or (info1.Extension = ".tif") Or (info1.Extension = ".tiff") Then
+                ' Only these extensions are processed, in upper or lower case. Other files are
+                ' skipped without being counted.
+                If (LCase(info1.Extension) = ".bmp") Or (LCase(info1.Extension) = ".jpg") Or (LCase(info1.Extension) = ".jpeg") Or (LCase(info1.Extension) = ".png") Or (LCase(info1.Extension) = ".tif") Or (LCase(info1.Extension) = ".tiff") Then
                     FileElse = info1.DirectoryName
                     If ComboBoxE2.SelectedIndex = 1 Then         '".bmp"
                         Filename1 = Path.GetFileNameWithoutExtension(info1.FullName)

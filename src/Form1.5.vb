@@ -175,7 +175,7 @@ Partial Public Class Form1
             ' searched.
             If (fInfo.Attributes And System.IO.FileAttributes.Directory) <> System.IO.FileAttributes.Directory Then
                 'If file is not a folder...
-                If fInfo.Extension = ".bmp" Or fInfo.Extension = ".jpg" Or fInfo.Extension = ".jpeg" Or fInfo.Extension = ".png" Or fInfo.Extension = ".tif" Or fInfo.Extension = ".tiff" Then
+                If LCase(fInfo.Extension) = ".bmp" Or LCase(fInfo.Extension) = ".jpg" Or LCase(fInfo.Extension) = ".jpeg" Or LCase(fInfo.Extension) = ".png" Or LCase(fInfo.Extension) = ".tif" Or LCase(fInfo.Extension) = ".tiff" Then
                     'And if extension equals that of an image...
                     Dim indir As String = fInfo.DirectoryName
                     Dim newext As String
@@ -464,7 +464,7 @@ Partial Public Class Form1
             Dim fInfo As New System.IO.FileInfo(files(i))
             If (fInfo.Attributes And System.IO.FileAttributes.Directory) <> System.IO.FileAttributes.Directory Then
                 'If file is not a folder...
-                If fInfo.Extension = ".bmp" Or fInfo.Extension = ".jpg" Or fInfo.Extension = ".jpeg" Or fInfo.Extension = ".png" Or fInfo.Extension = ".tif" Or fInfo.Extension = ".tiff" Then
+                If LCase(fInfo.Extension) = ".bmp" Or LCase(fInfo.Extension) = ".jpg" Or LCase(fInfo.Extension) = ".jpeg" Or LCase(fInfo.Extension) = ".png" Or LCase(fInfo.Extension) = ".tif" Or LCase(fInfo.Extension) = ".tiff" Then
                     'And if extension equals that of an image...
                     Dim indir As String = fInfo.DirectoryName
                     Dim newext As String

@@ -231,8 +231,8 @@ Partial Public Class Form1
             ' Folders in the drop are skipped, and only files with the listed extensions are
             ' processed.
             If ((fi.Attributes And FileAttributes.Directory) <> FileAttributes.Directory) Then
-                If fi.Extension = ".bmp" Or fi.Extension = ".jpg" Or fi.Extension = ".jpeg" _
-                Or fi.Extension = ".png" Or fi.Extension = ".tif" Or fi.Extension = ".tiff" Then
+                If LCase(fi.Extension) = ".bmp" Or LCase(fi.Extension) = ".jpg" Or LCase(fi.Extension) = ".jpeg" _
+                Or LCase(fi.Extension) = ".png" Or LCase(fi.Extension) = ".tif" Or LCase(fi.Extension) = ".tiff" Then
                     SourceD = fi.DirectoryName
 
                     If ComboBoxD2.SelectedIndex = 1 Then

@@ -44,7 +44,7 @@ Public Class Form2
             If (info1.Attributes And System.IO.FileAttributes.Directory) = System.IO.FileAttributes.Directory Then
                 MsgBox("Please drag and drop a sample image file")
             Else
-                If (info1.Extension = ".bmp") Or (info1.Extension = ".jpg") Or (info1.Extension = ".jpeg") Or (info1.Extension = ".png") Or (info1.Extension = ".tif") Or (info1.Extension = ".tiff") Then
+                If (LCase(info1.Extension) = ".bmp") Or (LCase(info1.Extension) = ".jpg") Or (LCase(info1.Extension) = ".jpeg") Or (LCase(info1.Extension) = ".png") Or (LCase(info1.Extension) = ".tif") Or (LCase(info1.Extension) = ".tiff") Then
                     ' The current tab of the default Form1 instance decides which file box
                     ' receives the path. Tabs with no branch, including index 1, ignore the drop.
                     If Form1.TabControl1.SelectedIndex = 0 Then

@@ -97,12 +97,13 @@ Module Ui
     End Function
 
     ''' <summary>
-    ''' Makes a new folder holding what a user might drop: a 40 x 30 red PNG, a 20 x 10 blue BMP, a
-    ''' text file and a folder. Returns their paths in that order.
+    ''' Makes a new folder holding what a user might drop: a 40 x 30 red PNG, a 20 x 10 blue BMP whose
+    ''' extension is in capitals, as cameras write it, a text file and a folder. Returns their paths
+    ''' in that order.
     ''' </summary>
     Public Function DropFiles() As String()
         Dim folder As String = Path.Combine(Root, Guid.NewGuid().ToString("N"))
-        Dim paths As String() = {Path.Combine(folder, "red.png"), Path.Combine(folder, "blue.bmp"), Path.Combine(folder, "notes.txt"), Path.Combine(folder, "more")}
+        Dim paths As String() = {Path.Combine(folder, "red.png"), Path.Combine(folder, "blue.BMP"), Path.Combine(folder, "notes.txt"), Path.Combine(folder, "more")}
         Directory.CreateDirectory(paths(3))
         Using red As New Bitmap(40, 30), blue As New Bitmap(20, 10)
             Graphics.FromImage(red).Clear(Color.Red)

@@ -114,7 +114,7 @@ Public Class WindowTests
                 set003 = "1"
                 Main.TabControl1.SelectedIndex = 2
                 Dim left As Integer = window.Left
-                Raise(window, "PictureBox1_DragDrop", Dropped(files(1)))
+                Assert.Empty(Answering(Sub() Raise(window, "PictureBox1_DragDrop", Dropped(files(1)))))
                 Assert.Equal(files(1), Main.FileBoxC1.Text)
                 Assert.False(Application.OpenForms.OfType(Of Global.Img2Drop.Form2)().Any())
                 Assert.Equal("0", Main.Form2Box1.Text)
