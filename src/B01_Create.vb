@@ -9,7 +9,7 @@ Module B01_Create
     ''' <summary>
     ''' Points Form1.settingsxml at Settings.xml in the folder Form1_Load has made and, when the
     ''' file is missing, writes it with the window's place and "0", meaning unset, for Set01 to
-    ''' Set41.
+    ''' Set41. The two colours, Set25 and Set32, are left empty instead, since "0" is black.
     ''' </summary>
     Public Sub CreateSettings()
         Form1.settingsxml = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData), _
@@ -25,7 +25,7 @@ Module B01_Create
         writer.WriteElementString("WinWidth", Form1.Width)
         writer.WriteElementString("WinHeight", Form1.Height)
         For i As Integer = 1 To 41
-            writer.WriteElementString("Set" & Format(i, "00"), "0")
+            writer.WriteElementString("Set" & Format(i, "00"), If(i = 25 Or i = 32, "", "0"))
         Next
         writer.WriteEndElement()
         writer.WriteEndDocument()

@@ -216,10 +216,18 @@ Partial Public Class Form1
 			ElseBoxC1.Text = set024
 		End If
 
-		If Not set025 = "" And Not set025 = "0" Then
+		If Not set026 = "" And Not set026 = "0" Then
+			ComboBoxD1.SelectedIndex = set026
+		Else
+			ComboBoxD1.SelectedIndex = 0
+		End If
+
+		' The colour comes after the list, whose choice sets a colour of its own, so a colour
+		' from the dialog is not overwritten.
+		If Not set025 = "" Then
 			Try
-				' The setting holds an OLE colour number; text that cannot be read as one falls
-				' back to white.
+				' The setting holds an OLE colour number, "0" being black; text that cannot be
+				' read as one falls back to white.
 				ColorBoxD1.BackColor = _
 				System.Drawing.ColorTranslator.FromOle(set025)
 			Catch ex As Exception
@@ -227,12 +235,6 @@ Partial Public Class Form1
 			End Try
 		Else
 			ColorBoxD1.BackColor = Color.White
-		End If
-
-		If Not set026 = "" And Not set026 = "0" Then
-			ComboBoxD1.SelectedIndex = set026
-		Else
-			ComboBoxD1.SelectedIndex = 0
 		End If
 
 		If Not set027 = "" And Not set027 = "0" Then
@@ -281,7 +283,13 @@ Partial Public Class Form1
 			ElseBoxD1.Text = set031
 		End If
 
-		If Not set032 = "" And Not set032 = "0" Then
+		If Not set033 = "" And Not set033 = "0" Then
+			ComboBoxE1.SelectedIndex = set033
+		Else
+			ComboBoxE1.SelectedIndex = 0
+		End If
+
+		If Not set032 = "" Then
 			Try
 				ColorBoxE1.BackColor = System.Drawing.ColorTranslator.FromOle(set032)
 			Catch ex As Exception
@@ -289,12 +297,6 @@ Partial Public Class Form1
 			End Try
 		Else
 			ColorBoxE1.BackColor = Color.White
-		End If
-
-		If Not set033 = "" And Not set033 = "0" Then
-			ComboBoxE1.SelectedIndex = set033
-		Else
-			ComboBoxE1.SelectedIndex = 0
 		End If
 
 		' Item 0 is the placeholder, so a saved index n names fontfamilies(n - 1); the index
@@ -308,7 +310,12 @@ Partial Public Class Form1
 		Next
 
 		If Not set034 = "" And Not set034 = "0" Then
-			ComboBoxE4.SelectedIndex = set034
+			' A saved index past the end of the font list picks the placeholder.
+			Try
+				ComboBoxE4.SelectedIndex = set034
+			Catch ex As Exception
+				ComboBoxE4.SelectedIndex = 0
+			End Try
 		Else
 			ComboBoxE4.SelectedIndex = 0
 		End If

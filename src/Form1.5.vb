@@ -134,8 +134,9 @@ Partial Public Class Form1
     End Sub
 
     Private Sub JPEGBoxA1_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles JPEGBoxA1.KeyPress
-        ' Only '0' to '9' reach the box, and every other character is swallowed.
-        If (e.KeyChar < Chr(48) Or e.KeyChar > Chr(57)) Then
+        ' Only '0' to '9' and control keys such as Backspace reach the box, and every other
+        ' character is swallowed.
+        If (e.KeyChar < Chr(48) Or e.KeyChar > Chr(57)) And Not Char.IsControl(e.KeyChar) Then
             e.Handled = True
         End If
     End Sub
@@ -235,25 +236,25 @@ Partial Public Class Form1
     'Process B - Variation ===========================================================================================================
     'Variation - Dropbox 1 - Default size controls
     Private Sub SizeBoxB1_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles SizeBoxB1.KeyPress
-        If (e.KeyChar < Chr(48) Or e.KeyChar > Chr(57)) Then
+        If (e.KeyChar < Chr(48) Or e.KeyChar > Chr(57)) And Not Char.IsControl(e.KeyChar) Then
             e.Handled = True
         End If
     End Sub
 
     Private Sub SizeBoxB2_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles SizeBoxB2.KeyPress
-        If (e.KeyChar < Chr(48) Or e.KeyChar > Chr(57)) Then
+        If (e.KeyChar < Chr(48) Or e.KeyChar > Chr(57)) And Not Char.IsControl(e.KeyChar) Then
             e.Handled = True
         End If
     End Sub
 
     Private Sub WidthBoxB1_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles WidthBoxB1.KeyPress
-        If (e.KeyChar < Chr(48) Or e.KeyChar > Chr(57)) Then
+        If (e.KeyChar < Chr(48) Or e.KeyChar > Chr(57)) And Not Char.IsControl(e.KeyChar) Then
             e.Handled = True
         End If
     End Sub
 
     Private Sub HeightBoxB1_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles HeightBoxB1.KeyPress
-        If (e.KeyChar < Chr(48) Or e.KeyChar > Chr(57)) Then
+        If (e.KeyChar < Chr(48) Or e.KeyChar > Chr(57)) And Not Char.IsControl(e.KeyChar) Then
             e.Handled = True
         End If
     End Sub 'KeyPress event handler specified for the textbox for numbers only.
@@ -429,7 +430,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub JPEGBoxB1_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles JPEGBoxB1.KeyPress
-        If (e.KeyChar < Chr(48) Or e.KeyChar > Chr(57)) Then
+        If (e.KeyChar < Chr(48) Or e.KeyChar > Chr(57)) And Not Char.IsControl(e.KeyChar) Then
             e.Handled = True
         End If
     End Sub

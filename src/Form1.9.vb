@@ -418,9 +418,9 @@ Partial Public Class Form1
     End Sub
 
     Private Sub ComboBoxE5_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles ComboBoxE5.KeyPress
-        ' Only the characters 0 to 9 get through. Control keys that arrive as characters, such as
-        ' Backspace, are discarded as well, since their codes fall below "0".
-        If ((e.KeyChar < "0"c) Or (e.KeyChar > "9"c)) Then
+        ' Only the characters 0 to 9 and control keys that arrive as characters, such as
+        ' Backspace and Ctrl+V, get through.
+        If ((e.KeyChar < "0"c) Or (e.KeyChar > "9"c)) And Not Char.IsControl(e.KeyChar) Then
             e.Handled = True
         End If
 

@@ -235,25 +235,25 @@ Partial Public Class Preferences1
 
 
     ''' <summary>
-    ''' Chr(48) to Chr(57) are the characters "0" to "9". Any other key character, control
-    ''' characters such as Backspace included, is swallowed by setting Handled, so typing cannot add
-    ''' a sign, decimal point or space.
+    ''' Chr(48) to Chr(57) are the characters "0" to "9". Any other key character but control
+    ''' characters such as Backspace is swallowed by setting Handled, so typing cannot add a sign,
+    ''' decimal point or space.
     ''' </summary>
     Private Sub TextBox1_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles ColorBoxB1.KeyPress
 
-        If e.KeyChar < Chr(48) Or e.KeyChar > Chr(57) Then e.Handled = True
+        If (e.KeyChar < Chr(48) Or e.KeyChar > Chr(57)) And Not Char.IsControl(e.KeyChar) Then e.Handled = True
 
     End Sub
 
     Private Sub TextBox2_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles ColorBoxB2.KeyPress
 
-        If e.KeyChar < Chr(48) Or e.KeyChar > Chr(57) Then e.Handled = True
+        If (e.KeyChar < Chr(48) Or e.KeyChar > Chr(57)) And Not Char.IsControl(e.KeyChar) Then e.Handled = True
 
     End Sub
 
     Private Sub TextBox3_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles ColorBoxB3.KeyPress
 
-        If e.KeyChar < Chr(48) Or e.KeyChar > Chr(57) Then e.Handled = True
+        If (e.KeyChar < Chr(48) Or e.KeyChar > Chr(57)) And Not Char.IsControl(e.KeyChar) Then e.Handled = True
 
     End Sub
 
@@ -325,7 +325,7 @@ Partial Public Class Preferences1
     ''' </summary>
     Private Sub WidthBoxB1_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles WidthBoxB1.KeyPress
 
-        If e.KeyChar < Chr(48) Or e.KeyChar > Chr(57) Then e.Handled = True
+        If (e.KeyChar < Chr(48) Or e.KeyChar > Chr(57)) And Not Char.IsControl(e.KeyChar) Then e.Handled = True
 
     End Sub
 
@@ -334,7 +334,7 @@ Partial Public Class Preferences1
     ''' </summary>
     Private Sub HeightBoxB1_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles HeightBoxB1.KeyPress
 
-        If e.KeyChar < Chr(48) Or e.KeyChar > Chr(57) Then e.Handled = True
+        If (e.KeyChar < Chr(48) Or e.KeyChar > Chr(57)) And Not Char.IsControl(e.KeyChar) Then e.Handled = True
 
     End Sub
 

@@ -12,8 +12,8 @@ Partial Public Class Preferences1
 
     Private Sub TextBoxD1_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TextBoxD1.KeyPress
         ' ChrW(48) to ChrW(57) are the characters '0' to '9'. Every other KeyPress character is
-        ' swallowed, including control characters such as Backspace (8) and Ctrl+V (22).
-        If e.KeyChar < ChrW(48) Or e.KeyChar > ChrW(57) Then
+        ' swallowed, except control characters such as Backspace (8) and Ctrl+V (22).
+        If (e.KeyChar < ChrW(48) Or e.KeyChar > ChrW(57)) And Not Char.IsControl(e.KeyChar) Then
             e.Handled = True
         End If
     End Sub
@@ -21,7 +21,7 @@ Partial Public Class Preferences1
     Private Sub ComboBoxE5_KeyPress(sender As Object, e As KeyPressEventArgs) Handles ComboBoxE5.KeyPress
         ' Same digit-only filter as TextBoxD1. It only affects typed characters; picking an item
         ' from ComboBoxE5's list does not raise KeyPress.
-        If e.KeyChar < ChrW(48) Or e.KeyChar > ChrW(57) Then
+        If (e.KeyChar < ChrW(48) Or e.KeyChar > ChrW(57)) And Not Char.IsControl(e.KeyChar) Then
             e.Handled = True
         End If
     End Sub

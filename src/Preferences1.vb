@@ -143,24 +143,26 @@ Partial Public Class Preferences1
             PathBoxC1.Text = set024
         End If
 
-        If set025 <> "" And set025 <> "0" Then
+        If set026 <> "" And set026 <> "0" Then
+            ComboBoxD1.SelectedIndex = set026
+        Else
+            ComboBoxD1.SelectedIndex = 0
+        End If
+
+        ' The colour comes after the list, whose choice sets a colour of its own, so a colour
+        ' from the dialog is not overwritten.
+        If set025 <> "" Then
             Try
                 ' The stored string is converted to an Integer OLE colour with red in the low
-                ' byte, so "255" gives red and "16777215" gives white. Text that does not convert
-                ' lands in the Catch and falls back to white. A stored "0" (black) is taken as
-                ' unset and also shows white.
+                ' byte, so "255" gives red, "16777215" white and "0" black. Text that does not
+                ' convert lands in the Catch and falls back to white. Empty means unset and also
+                ' shows white.
                 ColorBoxD1.BackColor = ColorTranslator.FromOle(set025)
             Catch ex As Exception
                 ColorBoxD1.BackColor = Color.White
             End Try
         Else
             ColorBoxD1.BackColor = Color.White
-        End If
-
-        If set026 <> "" And set026 <> "0" Then
-            ComboBoxD1.SelectedIndex = set026
-        Else
-            ComboBoxD1.SelectedIndex = 0
         End If
 
         If set027 <> "" And set027 <> "0" Then
@@ -200,7 +202,13 @@ Partial Public Class Preferences1
             ComboBoxE4.Items.Add(family.Name)
         Next
 
-        If set032 <> "" And set032 <> "0" Then
+        If set033 <> "" And set033 <> "0" Then
+            ComboBoxE1.SelectedIndex = set033
+        Else
+            ComboBoxE1.SelectedIndex = 0
+        End If
+
+        If set032 <> "" Then
             Try
                 ColorBoxE1.BackColor = ColorTranslator.FromOle(set032)
             Catch ex As Exception
@@ -210,17 +218,16 @@ Partial Public Class Preferences1
             ColorBoxE1.BackColor = Color.White
         End If
 
-        If set033 <> "" And set033 <> "0" Then
-            ComboBoxE1.SelectedIndex = set033
-        Else
-            ComboBoxE1.SelectedIndex = 0
-        End If
-
         If set034 <> "" And set034 <> "0" Then
             ' The stored value is a position in this list, not a font name. 0 is the placeholder
             ' and n is the nth entry of Form1.fontfamilies, so the items above must be added
-            ' first. If the font list changes, the same number picks another font.
-            ComboBoxE4.SelectedIndex = set034
+            ' first. If the font list changes, the same number picks another font, and a number
+            ' past its end picks the placeholder.
+            Try
+                ComboBoxE4.SelectedIndex = set034
+            Catch ex As Exception
+                ComboBoxE4.SelectedIndex = 0
+            End Try
         Else
             ComboBoxE4.SelectedIndex = 0
         End If

@@ -30,6 +30,12 @@ Public Class WindowTests
                 Preferences.SuffixBoxA1.Text = "_small"
                 Preferences.ComboBoxD1.SelectedIndex = 11
                 Preferences.NumericUpDownC1.Value = 12
+                For Each key As Char In {ChrW(8), "x"c}
+                    Dim typed As New KeyPressEventArgs(key)
+                    Raise(Preferences, "TextBoxD1_KeyPress", typed)
+                    Raise(Preferences, "ComboBoxE5_KeyPress", typed)
+                    Assert.Equal(key = "x"c, typed.Handled)
+                Next
                 Raise(Preferences, "OK_Button_Click")
                 Assert.False(Application.OpenForms.OfType(Of Global.Img2Drop.Preferences1)().Any())
 
@@ -39,6 +45,33 @@ Public Class WindowTests
                 Assert.Equal({"1", "3", "_small", "12", blue}, {"Set01", "Set06", "Set07", "Set22", "Set25"}.Select(Function(n) doc.SelectSingleNode("Data/" & n).InnerText))
                 Assert.Equal({"1", "3", "_small", "12", blue}, {set001, set006, set007, set022, set025})
                 IO.File.Delete(Main.settingsxml)
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub PreferencesBringBackADialogColourAndAFontPastTheList()
+        Run(Sub()
+                Dim file As String = Path.Combine(SettingsFolder, "Settings.xml")
+                If IO.File.Exists(file) Then IO.File.Delete(file)
+                OpenPreferences()
+                Assert.Equal(Color.White.ToArgb(), Preferences.ColorBoxD1.BackColor.ToArgb())
+                Assert.Equal(Color.White.ToArgb(), Preferences.ColorBoxE1.BackColor.ToArgb())
+                Preferences.ComboBoxD1.SelectedIndex = 11
+                Preferences.ColorBoxD1.BackColor = Color.Black
+                Preferences.ColorBoxE1.BackColor = Color.Black
+                Raise(Preferences, "OK_Button_Click")
+
+                Dim doc As New Xml.XmlDocument()
+                doc.Load(Main.settingsxml)
+                doc.SelectSingleNode("Data/Set34").InnerText = CStr(Main.fontfamilies.Length + 5)
+                doc.Save(Main.settingsxml)
+                ReadSettings()
+                Assert.Empty(Answering(Sub() Main.PreferencesToolStripMenuItem.PerformClick()))
+                Assert.Equal(Color.Black.ToArgb(), Preferences.ColorBoxD1.BackColor.ToArgb())
+                Assert.Equal(Color.Black.ToArgb(), Preferences.ColorBoxE1.BackColor.ToArgb())
+                Assert.Equal(0, Preferences.ComboBoxE4.SelectedIndex)
+                Preferences.Close()
+                IO.File.Delete(file)
             End Sub)
     End Sub
 
