@@ -50,9 +50,9 @@ Partial Public Class Form1
     ''' is the only flag DragEnter checks.
     ''' </summary>
     Private Sub TimerA2_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TimerA2.Tick
-        ' The format is checked before the destination. Without an output format, no destination
-        ' choice makes the box ready.
-        If Me.ComboBoxA2.SelectedIndex = 0 Or Me.ComboBoxA2.Text = "" Then
+        ' The look and the format are checked before the destination. Without a look or an output
+        ' format, no destination choice makes the box ready.
+        If Me.ComboBoxA2.SelectedIndex = 0 Or Me.ComboBoxA2.Text = "" Or Me.ComboBoxA1.SelectedIndex = 0 Then
             readyA = False
             Me.DropBoxA1.BackgroundImage = My.Resources.DropImages2a
             Me.ReadyBoxA1.Image = My.Resources.ready0

@@ -171,10 +171,15 @@ Public Class TabTests
     End Sub
 
     <Fact>
-    Public Sub DropBoxesStayShutWithoutAFormatAFolderOrAValidSuffix()
+    Public Sub DropBoxesStayShutWithoutALookAFormatAFolderOrAValidSuffix()
         Run(Sub()
                 Dim files As String() = DropFiles()
                 Dim folder As String = Path.GetDirectoryName(files(0))
+                Main.ComboBoxA1.SelectedIndex = 0
+                Main.ComboBoxA2.SelectedIndex = 1
+                Main.RadioButtonA2a.Checked = True
+                Assert.Null(Drop("A", files))
+
                 Main.ComboBoxA1.SelectedIndex = 1
                 Main.ComboBoxA2.SelectedIndex = 0
                 Main.RadioButtonA2c.Checked = True
