@@ -65,8 +65,9 @@ Module B02_Read
     ''' keep their new values.
     ''' </summary>
     Public Sub ReadSettings()
+        Dim reader As Xml.XmlTextReader = Nothing
         Try
-            Dim reader As Xml.XmlTextReader = New Xml.XmlTextReader(Form1.settingsxml)
+            reader = New Xml.XmlTextReader(Form1.settingsxml)
             ' With no resolver, DTD and external entity references are not fetched.
             reader.XmlResolver = Nothing
 
@@ -131,6 +132,9 @@ Module B02_Read
         Catch ex As Exception
             ' This replaces the exception's own detail, so the user never sees the cause.
             MsgBox("Application has encounted an error in reading its file.  Please relaunch it.")
+        Finally
+            ' A failed read closes the file too, so it is not left open.
+            If Not IsNothing(reader) Then reader.Close()
         End Try
     End Sub
 End Module
