@@ -162,6 +162,7 @@ Partial Public Class Preferences1
             End If
 
         End With
+        Pick.Dispose()
 
     End Sub
 
@@ -209,6 +210,7 @@ Partial Public Class Preferences1
             End If
 
         End With
+        Pick.Dispose()
 
 
     End Sub
@@ -382,6 +384,7 @@ Partial Public Class Preferences1
             End If
 
         End With
+        Pick.Dispose()
 
 
     End Sub
@@ -431,6 +434,7 @@ Partial Public Class Preferences1
             End If
 
         End With
+        Pick.Dispose()
 
     End Sub
 
@@ -479,6 +483,7 @@ Partial Public Class Preferences1
             End If
 
         End With
+        Pick.Dispose()
 
     End Sub
 

@@ -8,6 +8,7 @@ Partial Public Class Preferences1
         If colorientada.ShowDialog() = DialogResult.OK Then
             ColorBoxD1.BackColor = colorientada.Color
         End If
+        colorientada.Dispose()
     End Sub
 
     Private Sub TextBoxD1_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TextBoxD1.KeyPress
@@ -347,6 +348,7 @@ Partial Public Class Preferences1
         If colorientada.ShowDialog() = DialogResult.OK Then
             ColorBoxE1.BackColor = colorientada.Color
         End If
+        colorientada.Dispose()
     End Sub
 
     ''' <summary>
@@ -378,6 +380,7 @@ Partial Public Class Preferences1
                 PathBoxE1.Text = .SelectedPath
             End If
         End With
+        FolderBrowserE1.Dispose()
     End Sub
 
 End Class
