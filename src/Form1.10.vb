@@ -133,6 +133,7 @@ Partial Public Class Form1
                 ElseBoxE1.Text = folder.SelectedPath
             End If
         End With
+        folder.Dispose()
 
     End Sub
     Private Sub DropBoxE1_DragEnter(sender As Object, e As DragEventArgs) Handles DropBoxE1.DragEnter
@@ -230,7 +231,10 @@ Partial Public Class Form1
                             FontE = New Font(ComboBoxE4.Text, CSng(SizeE))
                         End If
 
-                        MyImage = WatermarQ(Image.FromFile(info1.FullName), wTextBoxE1.Text, FontE, BrushE, HScrollBarE1.Value, VScrollBarE1.Value, CInt(ComboBoxE5.Text), InterpolationMode.HighQualityBicubic)
+                        ' The original is released before the save, so it can be saved over.
+                        Dim original As Image = Image.FromFile(info1.FullName)
+                        MyImage = WatermarQ(original, wTextBoxE1.Text, FontE, BrushE, HScrollBarE1.Value, VScrollBarE1.Value, CInt(ComboBoxE5.Text), InterpolationMode.HighQualityBicubic)
+                        original.Dispose() : BrushE.Dispose() : FontE.Dispose()
 
                         If ComboBoxE2.SelectedIndex = 1 Then                   '".bmp"
                             MyImage.Save(Filepath1, ImageFormat.Bmp)
@@ -241,6 +245,7 @@ Partial Public Class Form1
                         ElseIf ComboBoxE2.SelectedIndex = 4 Then                   '".tif"
                             MyImage.Save(Filepath1, ImageFormat.Tiff)
                         End If
+                        MyImage.Dispose()
                         ' This is reached only after Save returns. Any exception from size
                         ' conversion, font creation, loading, watermarking or saving skips the
                         ' file silently and leaves it out of the count.

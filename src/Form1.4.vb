@@ -228,25 +228,27 @@ Partial Public Class Form1
                 ' general Catch below clears the label.
                 myFNameA = openFileDialog1.FileName
                 myFPathA = Path.GetFullPath(openFileDialog1.FileName)
+                Dim sampleA As Image = Image.FromFile(myFNameA)
                 ' The size shown is that of the file on disk, read before the rescale.
-                LabelA12.Text = "Original sample image: " & Image.FromFile(myFNameA).Width & " x " & Image.FromFile(myFNameA).Height
+                LabelA12.Text = "Original sample image: " & sampleA.Width & " x " & sampleA.Height
 
                 ' imgA keeps the scaled image with no look applied, so each effect starts from it
-                ' and looks never stack.
-                imgA = Rescale(Image.FromFile(myFNameA), PictureBoxA1.Width,
+                ' and looks never stack. The sample it replaces is disposed.
+                If Not IsNothing(imgA) Then imgA.Dispose()
+                imgA = Rescale(sampleA, PictureBoxA1.Width,
                                  PictureBoxA1.Height, InterpolationMode.HighQualityBicubic)
 
                 If (ComboBoxA1.SelectedIndex = 1) Then
                     Me.Cursor = Cursors.WaitCursor
-                    PictureBoxA1.Image = Monotone(imgA)
+                    ShowPreview(PictureBoxA1, Monotone(imgA))
                     Me.Cursor = Cursors.Default
                 ElseIf (ComboBoxA1.SelectedIndex = 2) Then
                     Me.Cursor = Cursors.WaitCursor
-                    PictureBoxA1.Image = Sepia(imgA)
+                    ShowPreview(PictureBoxA1, Sepia(imgA))
                     Me.Cursor = Cursors.Default
                 ElseIf (ComboBoxA1.SelectedIndex = 3) Then
                     Me.Cursor = Cursors.WaitCursor
-                    PictureBoxA1.Image = Emphasize(imgA, TrackBarA1.Value, TrackBarA2.Value, TrackBarA3.Value)
+                    ShowPreview(PictureBoxA1, Emphasize(imgA, TrackBarA1.Value, TrackBarA2.Value, TrackBarA3.Value))
                     Me.Cursor = Cursors.Default
                 End If
             Catch smallerr As System.IO.FileNotFoundException
@@ -255,10 +257,15 @@ Partial Public Class Form1
             Catch mediumerr As System.IO.FileLoadException
                 MsgBox(AppTitle & " cannot load the selected file.")
                 LabelA12.Text = ""
+            Catch badimage As OutOfMemoryException
+                ' Image.FromFile reports a file that is not a readable image this way.
+                MsgBox(AppTitle & " cannot load the selected file.")
+                LabelA12.Text = ""
             Catch generror As Exception
                 LabelA12.Text = ""
             Finally
             End Try
+            openFileDialog1.Dispose()
 
         ElseIf (ComboBoxA0.SelectedIndex = 2) Then
             Form2.Show()
@@ -297,6 +304,7 @@ Partial Public Class Form1
 
         gr.DrawImage(SourceImage, New Rectangle(New Point, SourceImage.Size), 0, 0,
                     SourceImage.Width, SourceImage.Height, GraphicsUnit.Pixel, ia)
+        gr.Dispose()
 
         Return newBMP
     End Function
@@ -320,6 +328,7 @@ Partial Public Class Form1
 
         gr.DrawImage(SourceImage, New Rectangle(New Point, SourceImage.Size), 0, 0,
                      SourceImage.Width, SourceImage.Height, GraphicsUnit.Pixel, ia)
+        gr.Dispose()
 
         Return newBMP
     End Function
@@ -398,13 +407,16 @@ Partial Public Class Form1
 
         'Source is drawn into create new image.
         graph.DrawImage(Source, rec0)
+        graph.Dispose()
 
         Return img0
 
     End Function
 
     ''' <summary>
-    ''' Returns a new Bitmap no larger than SizeW x SizeH and leaves the source unchanged.
+    ''' Returns a new Bitmap no larger than SizeW x SizeH. Every caller hands in an image made only
+    ''' for this call, such as a loaded file or a skewed, framed or watermarked copy, so the source
+    ''' is disposed once drawn.
     ''' </summary>
     Private Function Rescale(ByVal Source As Image, ByVal SizeW As Integer,
                                     ByVal SizeH As Integer,
@@ -449,10 +461,21 @@ Partial Public Class Form1
 
         'Source is drawn into create new image.
         graph.DrawImage(Source, rec0)
+        graph.Dispose()
+        Source.Dispose()
 
         Return img0
 
     End Function
+
+    ''' <summary>
+    ''' Shows Preview in Box and disposes the preview it replaces, which nothing else holds.
+    ''' </summary>
+    Private Sub ShowPreview(ByVal Box As PictureBox, ByVal Preview As Image)
+        Dim Replaced As Image = Box.Image
+        Box.Image = Preview
+        If Not IsNothing(Replaced) Then Replaced.Dispose()
+    End Sub
 
 
     Private Sub ComboBoxA1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBoxA1.SelectedIndexChanged
@@ -487,7 +510,7 @@ Partial Public Class Form1
                 ' Before any image is opened, imgA is Nothing and the call throws. The empty Catch
                 ' leaves the preview as it is.
                 Try
-                    PictureBoxA1.Image = Monotone(imgA)
+                    ShowPreview(PictureBoxA1, Monotone(imgA))
                 Catch ex As Exception
 
                 Finally
@@ -501,7 +524,7 @@ Partial Public Class Form1
                 TextBoxA2.Enabled = False
                 TextBoxA3.Enabled = False
                 Try
-                    PictureBoxA1.Image = Sepia(imgA)
+                    ShowPreview(PictureBoxA1, Sepia(imgA))
                 Catch ex As Exception
 
                 Finally
@@ -515,7 +538,7 @@ Partial Public Class Form1
                 TextBoxA2.Enabled = True
                 TextBoxA3.Enabled = True
                 Try
-                    PictureBoxA1.Image = Emphasize(imgA, TrackBarA1.Value, TrackBarA2.Value, TrackBarA3.Value)
+                    ShowPreview(PictureBoxA1, Emphasize(imgA, TrackBarA1.Value, TrackBarA2.Value, TrackBarA3.Value))
                 Catch ex As Exception
 
                 Finally
@@ -531,7 +554,7 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub TrackBarA1_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrackBarA1.ValueChanged
         Try
-            PictureBoxA1.Image = Emphasize(imgA, TrackBarA1.Value, TrackBarA2.Value, TrackBarA3.Value)
+            ShowPreview(PictureBoxA1, Emphasize(imgA, TrackBarA1.Value, TrackBarA2.Value, TrackBarA3.Value))
         Catch ex As Exception
 
         Finally
@@ -541,7 +564,7 @@ Partial Public Class Form1
 
     Private Sub TrackBarA2_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrackBarA2.ValueChanged
         Try
-            PictureBoxA1.Image = Emphasize(imgA, TrackBarA1.Value, TrackBarA2.Value, TrackBarA3.Value)
+            ShowPreview(PictureBoxA1, Emphasize(imgA, TrackBarA1.Value, TrackBarA2.Value, TrackBarA3.Value))
         Catch ex As Exception
 
         Finally
@@ -551,7 +574,7 @@ Partial Public Class Form1
 
     Private Sub TrackBarA3_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrackBarA3.ValueChanged
         Try
-            PictureBoxA1.Image = Emphasize(imgA, TrackBarA1.Value, TrackBarA2.Value, TrackBarA3.Value)
+            ShowPreview(PictureBoxA1, Emphasize(imgA, TrackBarA1.Value, TrackBarA2.Value, TrackBarA3.Value))
         Catch ex As Exception
 
         Finally

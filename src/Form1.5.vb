@@ -12,23 +12,26 @@ Partial Public Class Form1
         Try
             myFNameA = FileBoxA1.Text
             myFPathA = System.IO.Path.GetFullPath(FileBoxA1.Text)
-            ' The sample is scaled to the preview box size before the effect runs, so the effect
-            ' is computed on the small image, not on the full file.
-            imgA = Rescale(System.Drawing.Image.FromFile(myFNameA), Me.PictureBoxA1.Width, Me.PictureBoxA1.Height, System.Drawing.Drawing2D.InterpolationMode.HighQualityBicubic)
+            Dim sampleA As System.Drawing.Image = System.Drawing.Image.FromFile(myFNameA)
             ' The label reports the size of the file as loaded, not of the scaled preview.
-            Me.LabelA12.Text = "Original sample image: " & System.Drawing.Image.FromFile(myFNameA).Width & " x " & System.Drawing.Image.FromFile(myFNameA).Height
+            Me.LabelA12.Text = "Original sample image: " & sampleA.Width & " x " & sampleA.Height
+            ' The sample is scaled to the preview box size before the effect runs, so the effect
+            ' is computed on the small image, not on the full file. Rescale disposes sampleA, and
+            ' the sample imgA held before is disposed here.
+            If Not IsNothing(imgA) Then imgA.Dispose()
+            imgA = Rescale(sampleA, Me.PictureBoxA1.Width, Me.PictureBoxA1.Height, System.Drawing.Drawing2D.InterpolationMode.HighQualityBicubic)
             ' Index 0 applies no effect, so the preview box keeps whatever image it showed before.
             If Me.ComboBoxA1.SelectedIndex = 1 Then
                 Me.Cursor = Cursors.WaitCursor
-                Me.PictureBoxA1.Image = Monotone(imgA)
+                ShowPreview(Me.PictureBoxA1, Monotone(imgA))
                 Me.Cursor = Cursors.Default
             ElseIf Me.ComboBoxA1.SelectedIndex = 2 Then
                 Me.Cursor = Cursors.WaitCursor
-                Me.PictureBoxA1.Image = Sepia(imgA)
+                ShowPreview(Me.PictureBoxA1, Sepia(imgA))
                 Me.Cursor = Cursors.Default
             ElseIf Me.ComboBoxA1.SelectedIndex = 3 Then
                 Me.Cursor = Cursors.WaitCursor
-                Me.PictureBoxA1.Image = Emphasize(imgA, Me.TrackBarA1.Value, Me.TrackBarA2.Value, Me.TrackBarA3.Value)
+                ShowPreview(Me.PictureBoxA1, Emphasize(imgA, Me.TrackBarA1.Value, Me.TrackBarA2.Value, Me.TrackBarA3.Value))
                 Me.Cursor = Cursors.Default
             End If
         Catch ex As System.IO.FileNotFoundException
@@ -37,9 +40,13 @@ Partial Public Class Form1
         Catch ex As System.IO.FileLoadException
             MsgBox(AppTitle & " cannot load the selected file.")
             Me.LabelA12.Text = ""
+        Catch ex As OutOfMemoryException
+            ' Image.FromFile reports a file that is not a readable image this way.
+            MsgBox(AppTitle & " cannot load the selected file.")
+            Me.LabelA12.Text = ""
         Catch ex As Exception
-            ' Any other failure, such as a file that is not a readable image, only clears the size
-            ' label, with no message.
+            ' Any other failure, such as an empty or invalid path, only clears the size label,
+            ' with no message.
             Me.LabelA12.Text = ""
         End Try
     End Sub
@@ -129,6 +136,7 @@ Partial Public Class Form1
                 Me.ElseBoxA1.Text = .SelectedPath
             End If
         End With
+        dlg.Dispose()
 
 
     End Sub
@@ -211,14 +219,18 @@ Partial Public Class Form1
                     Try
                         'modify image...
                         Dim img As System.Drawing.Image = Nothing
-                        If Me.ComboBoxA1.SelectedIndex = 1 Then img = Monotone(System.Drawing.Image.FromFile(fInfo.FullName))
-                        If Me.ComboBoxA1.SelectedIndex = 2 Then img = Sepia(System.Drawing.Image.FromFile(fInfo.FullName))
-                        If Me.ComboBoxA1.SelectedIndex = 3 Then img = Emphasize(System.Drawing.Image.FromFile(fInfo.FullName), Me.TrackBarA1.Value, Me.TrackBarA2.Value, Me.TrackBarA3.Value)
+                        ' The original is released before the save, so it can be saved over.
+                        Dim original As System.Drawing.Image = System.Drawing.Image.FromFile(fInfo.FullName)
+                        If Me.ComboBoxA1.SelectedIndex = 1 Then img = Monotone(original)
+                        If Me.ComboBoxA1.SelectedIndex = 2 Then img = Sepia(original)
+                        If Me.ComboBoxA1.SelectedIndex = 3 Then img = Emphasize(original, Me.TrackBarA1.Value, Me.TrackBarA2.Value, Me.TrackBarA3.Value)
+                        original.Dispose()
                         'and save it...
                         If Me.ComboBoxA2.SelectedIndex = 1 Then img.Save(outdir, System.Drawing.Imaging.ImageFormat.Bmp)
                         If Me.ComboBoxA2.SelectedIndex = 2 Then img.Save(outdir, System.Drawing.Imaging.ImageFormat.Jpeg)
                         If Me.ComboBoxA2.SelectedIndex = 3 Then img.Save(outdir, System.Drawing.Imaging.ImageFormat.Png)
                         If Me.ComboBoxA2.SelectedIndex = 4 Then img.Save(outdir, System.Drawing.Imaging.ImageFormat.Tiff)
+                        img.Dispose()
                         ' ct counts only files whose save returned without an exception.
                         ct = ct + 1
                     Catch ex As Exception
@@ -274,14 +286,13 @@ Partial Public Class Form1
 
     Private Sub TimerB1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TimerB1.Tick
         If IsInteger(Me.SizeBoxB1.Text) = True Then
-            ' Only values above 10000 are pulled back to 9999. Exactly 10000 stays, and TimerB0
-            ' then treats it as out of range.
-            If CInt(Me.SizeBoxB1.Text) > 10000 Then
+            ' Values of 10000 and above are pulled back to 9999, the largest size TimerB0 takes.
+            If CInt(Me.SizeBoxB1.Text) >= 10000 Then
                 Me.SizeBoxB1.Text = "9999"
             End If
         End If
         If IsInteger(Me.SizeBoxB2.Text) = True Then
-            If CInt(Me.SizeBoxB2.Text) > 10000 Then
+            If CInt(Me.SizeBoxB2.Text) >= 10000 Then
                 Me.SizeBoxB2.Text = "9999"
             End If
         End If
@@ -425,6 +436,7 @@ Partial Public Class Form1
                 Me.ElseBoxB1.Text = .SelectedPath
             End If
         End With
+        dlg.Dispose()
 
 
     End Sub
@@ -495,13 +507,15 @@ Partial Public Class Form1
                         'modify image...
                         Dim img As System.Drawing.Image = Nothing
                         ' The typed width and height are used as given. Empty text makes CInt
-                        ' throw, which the catch below turns into an uncounted file.
+                        ' throw, which the catch below turns into an uncounted file. Rescale
+                        ' disposes the loaded original, so it can be saved over.
                         img = Rescale(System.Drawing.Image.FromFile(fInfo.FullName), CInt(Me.WidthBoxB1.Text), CInt(Me.HeightBoxB1.Text), System.Drawing.Drawing2D.InterpolationMode.HighQualityBicubic)
                         'and save it...
                         If Me.ComboBoxB2.SelectedIndex = 1 Then img.Save(outdir, System.Drawing.Imaging.ImageFormat.Bmp)
                         If Me.ComboBoxB2.SelectedIndex = 2 Then img.Save(outdir, System.Drawing.Imaging.ImageFormat.Jpeg)
                         If Me.ComboBoxB2.SelectedIndex = 3 Then img.Save(outdir, System.Drawing.Imaging.ImageFormat.Png)
                         If Me.ComboBoxB2.SelectedIndex = 4 Then img.Save(outdir, System.Drawing.Imaging.ImageFormat.Tiff)
+                        img.Dispose()
                         ct = ct + 1
                     Catch ex As Exception
                     End Try

@@ -34,25 +34,27 @@ Partial Public Class Form1
                 myFNameC = OFDbox1.FileName
                 myFPathC = System.IO.Path.GetFullPath(OFDbox1.FileName)
                 ' Both images are loaded before the preview so the size labels and the transforms
-                ' work from the same file.
-                Me.LabelC3.Text = "Original sample image: " & Bitmap.FromFile(myFNameC).Width & " x " & Bitmap.FromFile(myFNameC).Height
+                ' work from the same file. The two they replace are disposed.
+                Dim sampleC As Image = Bitmap.FromFile(myFNameC)
+                Me.LabelC3.Text = "Original sample image: " & sampleC.Width & " x " & sampleC.Height
 
-                imgC0 = Bitmap.FromFile(myFNameC)
+                If Not IsNothing(imgC) Then imgC0.Dispose() : imgC.Dispose()
+                imgC0 = sampleC
                 imgC = Bitmap.FromFile(myFNameC)
 
                 ' The preview follows whichever transform is checked. Skews are scaled into the
                 ' picture box minus a 100 x 50 margin.
                 If RadioButtonC3a.Checked Then
-                    PictureBoxC1.Image = Rescale(SkewH(imgC, Convert.ToInt32(NumericUpDownC1.Value), InterpolationMode.HighQualityBicubic), PictureBoxC1.Width - 100, PictureBoxC1.Height - 50, InterpolationMode.HighQualityBicubic)
+                    ShowPreview(PictureBoxC1, Rescale(SkewH(imgC, Convert.ToInt32(NumericUpDownC1.Value), InterpolationMode.HighQualityBicubic), PictureBoxC1.Width - 100, PictureBoxC1.Height - 50, InterpolationMode.HighQualityBicubic))
 
                 ElseIf RadioButtonC3b.Checked Then
-                    PictureBoxC1.Image = Rescale(SkewV(imgC, Convert.ToInt32(NumericUpDownC2.Value), InterpolationMode.HighQualityBicubic), PictureBoxC1.Width - 100, PictureBoxC1.Height - 50, InterpolationMode.HighQualityBicubic)
+                    ShowPreview(PictureBoxC1, Rescale(SkewV(imgC, Convert.ToInt32(NumericUpDownC2.Value), InterpolationMode.HighQualityBicubic), PictureBoxC1.Width - 100, PictureBoxC1.Height - 50, InterpolationMode.HighQualityBicubic))
 
                 ElseIf RadioButtonC3c.Checked Then
-                    PictureBoxC1.Image = FlipH(imgC, InterpolationMode.HighQualityBicubic)
+                    ShowPreview(PictureBoxC1, FlipH(imgC, InterpolationMode.HighQualityBicubic))
 
                 ElseIf RadioButtonC3d.Checked Then
-                    PictureBoxC1.Image = FlipV(imgC, InterpolationMode.HighQualityBicubic)
+                    ShowPreview(PictureBoxC1, FlipV(imgC, InterpolationMode.HighQualityBicubic))
 
                 End If
 
@@ -65,10 +67,15 @@ Partial Public Class Form1
 
                 MsgBox(AppTitle & " cannot load the selected file.", MsgBoxStyle.OkOnly)
                 LabelC3.Text = ""
+            Catch ex As OutOfMemoryException
+                ' Bitmap.FromFile reports a file that is not a readable image this way.
+                MsgBox(AppTitle & " cannot load the selected file.", MsgBoxStyle.OkOnly)
+                LabelC3.Text = ""
             Catch ex As Exception
 
                 LabelC3.Text = ""
             End Try
+            OFDbox1.Dispose()
 
         ElseIf ComboBoxC0.SelectedIndex = 2 Then
 
@@ -124,6 +131,7 @@ Partial Public Class Form1
             g.DrawImage(Source, mypara1)
         Else g.DrawImage(Source, mypara2)
         End If
+        g.Dispose()
 
         Return Target
 
@@ -156,6 +164,7 @@ Partial Public Class Form1
             g.DrawImage(Source, mypara1)
         Else g.DrawImage(Source, mypara2)
         End If
+        g.Dispose()
 
         Return Target
 
@@ -178,6 +187,7 @@ Partial Public Class Form1
         Img.RotateFlip(RotateFlipType.RotateNoneFlipX)
         g.InterpolationMode = Quality
         g.DrawImage(Img, New Point(0, 0))
+        g.Dispose() : Img.Dispose()
 
         Return Target
 
@@ -195,6 +205,7 @@ Partial Public Class Form1
         Dim Img As Image = DirectCast(Source.Clone, Image)
         Img.RotateFlip(RotateFlipType.RotateNoneFlipY)
         g.DrawImage(Img, New Point(0, 0))
+        g.Dispose() : Img.Dispose()
 
         Return Target
 
@@ -208,7 +219,7 @@ Partial Public Class Form1
     Private Sub NumericUpDownC1_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NumericUpDownC1.ValueChanged
 
         Try
-            PictureBoxC1.Image = Rescale(SkewH(imgC, Convert.ToInt32(NumericUpDownC1.Value), InterpolationMode.HighQualityBicubic), PictureBoxC1.Width - 100, PictureBoxC1.Height - 50, InterpolationMode.HighQualityBicubic)
+            ShowPreview(PictureBoxC1, Rescale(SkewH(imgC, Convert.ToInt32(NumericUpDownC1.Value), InterpolationMode.HighQualityBicubic), PictureBoxC1.Width - 100, PictureBoxC1.Height - 50, InterpolationMode.HighQualityBicubic))
 
             ' Adds the skew to the original width to match the Target size in SkewH. For 400 x 300
             ' and 50, this shows "450 x 300". Before any image is loaded imgC0 is Nothing, and the
@@ -224,7 +235,7 @@ Partial Public Class Form1
     Private Sub NumericUpDownC2_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NumericUpDownC2.ValueChanged
 
         Try
-            PictureBoxC1.Image = Rescale(SkewV(imgC, Convert.ToInt32(NumericUpDownC2.Value), InterpolationMode.HighQualityBicubic), PictureBoxC1.Width - 100, PictureBoxC1.Height - 50, InterpolationMode.HighQualityBicubic)
+            ShowPreview(PictureBoxC1, Rescale(SkewV(imgC, Convert.ToInt32(NumericUpDownC2.Value), InterpolationMode.HighQualityBicubic), PictureBoxC1.Width - 100, PictureBoxC1.Height - 50, InterpolationMode.HighQualityBicubic))
 
             ' Adds the skew to the original height to match the Target size in SkewV.
             LabelC4.Text = "New dimensions: " & (imgC0.Width) & " x " & imgC0.Height + NumericUpDownC2.Value
@@ -316,7 +327,7 @@ Partial Public Class Form1
 
         If RadioButtonC3c.Checked = True Then
             Try
-                PictureBoxC1.Image = FlipH(imgC, InterpolationMode.HighQualityBicubic)
+                ShowPreview(PictureBoxC1, FlipH(imgC, InterpolationMode.HighQualityBicubic))
                 ' Refresh forces an immediate repaint of the new flipped preview.
                 PictureBoxC1.Refresh()
             Catch ex As Exception
@@ -329,7 +340,7 @@ Partial Public Class Form1
 
         If RadioButtonC3d.Checked = True Then
             Try
-                PictureBoxC1.Image = FlipV(imgC, InterpolationMode.HighQualityBicubic)
+                ShowPreview(PictureBoxC1, FlipV(imgC, InterpolationMode.HighQualityBicubic))
                 PictureBoxC1.Refresh()
             Catch ex As Exception
             End Try
@@ -341,7 +352,7 @@ Partial Public Class Form1
 
         If RadioButtonC3a.Checked = True Then
             Try
-                PictureBoxC1.Image = Rescale(SkewH(imgC, Convert.ToInt32(NumericUpDownC1.Value), InterpolationMode.HighQualityBicubic), PictureBoxC1.Width - 100, PictureBoxC1.Height - 50, InterpolationMode.HighQualityBicubic)
+                ShowPreview(PictureBoxC1, Rescale(SkewH(imgC, Convert.ToInt32(NumericUpDownC1.Value), InterpolationMode.HighQualityBicubic), PictureBoxC1.Width - 100, PictureBoxC1.Height - 50, InterpolationMode.HighQualityBicubic))
             Catch ex As Exception
             End Try
         End If
@@ -352,7 +363,7 @@ Partial Public Class Form1
 
         If RadioButtonC3b.Checked = True Then
             Try
-                PictureBoxC1.Image = Rescale(SkewV(imgC, Convert.ToInt32(NumericUpDownC2.Value), InterpolationMode.HighQualityBicubic), PictureBoxC1.Width - 100, PictureBoxC1.Height - 50, InterpolationMode.HighQualityBicubic)
+                ShowPreview(PictureBoxC1, Rescale(SkewV(imgC, Convert.ToInt32(NumericUpDownC2.Value), InterpolationMode.HighQualityBicubic), PictureBoxC1.Width - 100, PictureBoxC1.Height - 50, InterpolationMode.HighQualityBicubic))
             Catch ex As Exception
             End Try
         End If
@@ -393,7 +404,7 @@ Partial Public Class Form1
 
         Try
             If RadioButtonC3a.Checked = True Then
-                PictureBoxC1.Image = Rescale(SkewH(imgC, Convert.ToInt32(NumericUpDownC1.Value), InterpolationMode.HighQualityBicubic), PictureBoxC1.Width - 100, PictureBoxC1.Height - 50, InterpolationMode.HighQualityBicubic)
+                ShowPreview(PictureBoxC1, Rescale(SkewH(imgC, Convert.ToInt32(NumericUpDownC1.Value), InterpolationMode.HighQualityBicubic), PictureBoxC1.Width - 100, PictureBoxC1.Height - 50, InterpolationMode.HighQualityBicubic))
             End If
         Catch ex As Exception
         End Try
@@ -404,7 +415,7 @@ Partial Public Class Form1
 
         Try
             If RadioButtonC3b.Checked = True Then
-                PictureBoxC1.Image = Rescale(SkewV(imgC, Convert.ToInt32(NumericUpDownC2.Value), InterpolationMode.HighQualityBicubic), PictureBoxC1.Width - 100, PictureBoxC1.Height - 50, InterpolationMode.HighQualityBicubic)
+                ShowPreview(PictureBoxC1, Rescale(SkewV(imgC, Convert.ToInt32(NumericUpDownC2.Value), InterpolationMode.HighQualityBicubic), PictureBoxC1.Width - 100, PictureBoxC1.Height - 50, InterpolationMode.HighQualityBicubic))
             End If
         Catch ex As Exception
         End Try
@@ -421,22 +432,24 @@ Partial Public Class Form1
             myFNameC = FileBoxC1.Text
             myFPathC = System.IO.Path.GetFullPath(FileBoxC1.Text)
 
-            imgC0 = Bitmap.FromFile(myFNameC)
+            Dim sampleC As Image = Bitmap.FromFile(myFNameC)
+            If Not IsNothing(imgC) Then imgC0.Dispose() : imgC.Dispose()
+            imgC0 = sampleC
             imgC = Bitmap.FromFile(myFNameC)
 
-            LabelC3.Text = "Original sample image: " & Bitmap.FromFile(myFNameC).Width & " x " & Bitmap.FromFile(myFNameC).Height
+            LabelC3.Text = "Original sample image: " & imgC0.Width & " x " & imgC0.Height
 
             If RadioButtonC3a.Checked Then
-                PictureBoxC1.Image = Rescale(SkewH(imgC, Convert.ToInt32(NumericUpDownC1.Value), InterpolationMode.HighQualityBicubic), PictureBoxC1.Width - 100, PictureBoxC1.Height - 50, InterpolationMode.HighQualityBicubic)
+                ShowPreview(PictureBoxC1, Rescale(SkewH(imgC, Convert.ToInt32(NumericUpDownC1.Value), InterpolationMode.HighQualityBicubic), PictureBoxC1.Width - 100, PictureBoxC1.Height - 50, InterpolationMode.HighQualityBicubic))
 
             ElseIf RadioButtonC3b.Checked Then
-                PictureBoxC1.Image = Rescale(SkewV(imgC, Convert.ToInt32(NumericUpDownC2.Value), InterpolationMode.HighQualityBicubic), PictureBoxC1.Width - 100, PictureBoxC1.Height - 50, InterpolationMode.HighQualityBicubic)
+                ShowPreview(PictureBoxC1, Rescale(SkewV(imgC, Convert.ToInt32(NumericUpDownC2.Value), InterpolationMode.HighQualityBicubic), PictureBoxC1.Width - 100, PictureBoxC1.Height - 50, InterpolationMode.HighQualityBicubic))
 
             ElseIf RadioButtonC3c.Checked Then
-                PictureBoxC1.Image = FlipH(imgC, InterpolationMode.HighQualityBicubic)
+                ShowPreview(PictureBoxC1, FlipH(imgC, InterpolationMode.HighQualityBicubic))
 
             ElseIf RadioButtonC3d.Checked Then
-                PictureBoxC1.Image = FlipV(imgC, InterpolationMode.HighQualityBicubic)
+                ShowPreview(PictureBoxC1, FlipV(imgC, InterpolationMode.HighQualityBicubic))
 
             End If
 
@@ -445,6 +458,10 @@ Partial Public Class Form1
             MsgBox(AppTitle & " cannot locate the selected file.", MsgBoxStyle.OkOnly)
             LabelC3.Text = ""
         Catch ex As System.IO.FileLoadException
+
+            MsgBox(AppTitle & " cannot load the selected file.", MsgBoxStyle.OkOnly)
+            LabelC3.Text = ""
+        Catch ex As OutOfMemoryException
 
             MsgBox(AppTitle & " cannot load the selected file.", MsgBoxStyle.OkOnly)
             LabelC3.Text = ""
@@ -560,6 +577,7 @@ Partial Public Class Form1
                 ElseBoxC1.Text = .SelectedPath
             End If
         End With
+        fbd.Dispose()
 
     End Sub
 

@@ -84,21 +84,25 @@ Partial Public Class Form1
                         ' then throws inside the Try and the file is not counted.
                         png = Nothing
 
+                        ' The original is released before the save, so it can be saved over.
+                        Dim original As System.Drawing.Image = System.Drawing.Image.FromFile(MyFile.FullName)
+
                         If RadioButtonC3a.Checked = True Then
                             ' NumericUpDown values are Decimal. Convert.ToInt32 rounds halves to
                             ' even, so 2.5 becomes 2 and 3.5 becomes 4.
-                            png = SkewH(System.Drawing.Image.FromFile(MyFile.FullName), Convert.ToInt32(NumericUpDownC1.Value), InterpolationMode.HighQualityBicubic)
+                            png = SkewH(original, Convert.ToInt32(NumericUpDownC1.Value), InterpolationMode.HighQualityBicubic)
 
                         ElseIf RadioButtonC3b.Checked = True Then
-                            png = SkewV(System.Drawing.Image.FromFile(MyFile.FullName), Convert.ToInt32(NumericUpDownC2.Value), InterpolationMode.HighQualityBicubic)
+                            png = SkewV(original, Convert.ToInt32(NumericUpDownC2.Value), InterpolationMode.HighQualityBicubic)
 
                         ElseIf RadioButtonC3c.Checked = True Then
-                            png = FlipH(System.Drawing.Image.FromFile(MyFile.FullName), InterpolationMode.HighQualityBicubic)
+                            png = FlipH(original, InterpolationMode.HighQualityBicubic)
 
                         ElseIf RadioButtonC3d.Checked = True Then
-                            png = FlipV(System.Drawing.Image.FromFile(MyFile.FullName), InterpolationMode.HighQualityBicubic)
+                            png = FlipV(original, InterpolationMode.HighQualityBicubic)
 
                         End If
+                        original.Dispose()
 
                         ' These branches must match the extension branches above, or the file
                         ' content and its extension will disagree.
@@ -115,6 +119,7 @@ Partial Public Class Form1
                             png.Save(NewFilePath, ImageFormat.Tiff)
 
                         End If
+                        png.Dispose()
 
                         ' Counted only once Save has returned without an exception.
                         success = success + 1
@@ -165,12 +170,15 @@ Partial Public Class Form1
                 myFNameD = openfiledialog.FileName()
                 myFPathD = System.IO.Path.GetFullPath(openfiledialog.FileName())
 
-                LabelD2.Text = "Original sample image: " & Bitmap.FromFile(myFNameD).Width() & " x " & Bitmap.FromFile(myFNameD).Height()
+                Dim sampleD As Image = System.Drawing.Image.FromFile(myFNameD)
+                LabelD2.Text = "Original sample image: " & sampleD.Width() & " x " & sampleD.Height()
 
-                imgD = System.Drawing.Image.FromFile(myFNameD)
+                ' The sample it replaces is disposed.
+                If Not IsNothing(imgD) Then imgD.Dispose()
+                imgD = sampleD
                 ' The preview is the framed image scaled to the picture box. The label above
                 ' reports the size before framing.
-                PictureBoxD1.Image = Rescale(RectFrame(imgD, TrackBarD1.Value), PictureBoxD1.Width, PictureBoxD1.Height, InterpolationMode.HighQualityBicubic)
+                ShowPreview(PictureBoxD1, Rescale(RectFrame(imgD, TrackBarD1.Value), PictureBoxD1.Width, PictureBoxD1.Height, InterpolationMode.HighQualityBicubic))
 
                 ' The new size is shown only when TextBoxD1 is not empty, which is the same test
                 ' the colour handler uses before redrawing.
@@ -189,10 +197,16 @@ Partial Public Class Form1
                 MsgBox(AppTitle & " cannot load the selected file.")
                 LabelD2.Text = ""
 
+            Catch OOMex As OutOfMemoryException
+                ' Image.FromFile reports a file that is not a readable image this way.
+                MsgBox(AppTitle & " cannot load the selected file.")
+                LabelD2.Text = ""
+
             Catch ex As Exception
                 LabelD2.Text = ""
 
             End Try
+            openfiledialog.Dispose()
 
         ElseIf ComboBoxD0.SelectedIndex = 2 Then
             Form2.Show()
@@ -246,6 +260,7 @@ Partial Public Class Form1
         G.Clear(ColorBoxD1.BackColor)
         G.InterpolationMode = Quality
         G.DrawImage(Source, Rect2)
+        G.Dispose() : B_B.Dispose()
         RectFrame = B
 
     End Function
@@ -556,7 +571,7 @@ Partial Public Class Form1
         ' yet, is ignored and leaves the old preview in place.
         Try
             If TextBoxD1.Text <> "" Then
-                PictureBoxD1.Image = Rescale(RectFrame(imgD, TrackBarD1.Value), PictureBoxD1.Width, PictureBoxD1.Height, InterpolationMode.HighQualityBicubic)
+                ShowPreview(PictureBoxD1, Rescale(RectFrame(imgD, TrackBarD1.Value), PictureBoxD1.Width, PictureBoxD1.Height, InterpolationMode.HighQualityBicubic))
             End If
 
         Catch ex As Exception
@@ -576,6 +591,7 @@ Partial Public Class Form1
         If (myColorDialog.ShowDialog() = DialogResult.OK) Then
             ColorBoxD1.BackColor = myColorDialog.Color
         End If
+        myColorDialog.Dispose()
 
     End Sub
 

@@ -14,10 +14,10 @@ Partial Public Class Form1
             If TextBoxD1.Text <> "" Then
 
 
-                PictureBoxD1.Image = Rescale(RectFrame(imgD, TrackBarD1.Value, Drawing2D.InterpolationMode.HighQualityBicubic), _
+                ShowPreview(PictureBoxD1, Rescale(RectFrame(imgD, TrackBarD1.Value, Drawing2D.InterpolationMode.HighQualityBicubic), _
                                              PictureBoxD1.Width,
                                              PictureBoxD1.Height,
-                                             Drawing2D.InterpolationMode.HighQualityBicubic)
+                                             Drawing2D.InterpolationMode.HighQualityBicubic))
 
                 If TextBoxD1.Text <> "" Then
                     ' Each side grows by twice the border width. For example, 800 x 600 with a
@@ -38,7 +38,7 @@ Partial Public Class Form1
         Try
             If TextBoxD1.Text <> "" Then
 
-                PictureBoxD1.Image = Rescale(RectFrame(imgD, TrackBarD1.Value, Drawing2D.InterpolationMode.HighQualityBicubic), PictureBoxD1.Width, PictureBoxD1.Height, Drawing2D.InterpolationMode.HighQualityBicubic)
+                ShowPreview(PictureBoxD1, Rescale(RectFrame(imgD, TrackBarD1.Value, Drawing2D.InterpolationMode.HighQualityBicubic), PictureBoxD1.Width, PictureBoxD1.Height, Drawing2D.InterpolationMode.HighQualityBicubic))
 
                 If TextBoxD1.Text <> "" Then
                     LabelD3.Text = "New dimensions: " & _
@@ -84,10 +84,13 @@ Partial Public Class Form1
 
             myFNameD = FileBoxD1.Text
             myFPathD = System.IO.Path.GetFullPath(FileBoxD1.Text)
-            imgD = System.Drawing.Image.FromFile(myFNameD)
-            LabelD2.Text = "Original sample image: " & System.Drawing.Image.FromFile(myFNameD).Width & " x " & System.Drawing.Image.FromFile(myFNameD).Height
+            Dim sampleD As System.Drawing.Image = System.Drawing.Image.FromFile(myFNameD)
+            ' The sample it replaces is disposed.
+            If Not IsNothing(imgD) Then imgD.Dispose()
+            imgD = sampleD
+            LabelD2.Text = "Original sample image: " & imgD.Width & " x " & imgD.Height
 
-            PictureBoxD1.Image = Rescale(RectFrame(imgD, TrackBarD1.Value, Drawing2D.InterpolationMode.HighQualityBicubic), PictureBoxD1.Width, PictureBoxD1.Height, Drawing2D.InterpolationMode.HighQualityBicubic)
+            ShowPreview(PictureBoxD1, Rescale(RectFrame(imgD, TrackBarD1.Value, Drawing2D.InterpolationMode.HighQualityBicubic), PictureBoxD1.Width, PictureBoxD1.Height, Drawing2D.InterpolationMode.HighQualityBicubic))
 
             If TextBoxD1.Text <> "" Then
                 LabelD3.Text = "New dimensions: " & _
@@ -100,9 +103,11 @@ Partial Public Class Form1
         Catch flex As System.IO.FileLoadException
             MsgBox(AppTitle & " cannot load the selected file.")
             LabelD2.Text = ""
+        Catch oom As OutOfMemoryException
+            ' Image.FromFile reports an unknown image format as OutOfMemoryException.
+            MsgBox(AppTitle & " cannot load the selected file.")
+            LabelD2.Text = ""
         Catch ex As Exception
-            ' Image.FromFile reports an unknown image format as OutOfMemoryException, so
-            ' unreadable images land here and only the label is cleared.
             LabelD2.Text = ""
         End Try
     End Sub
@@ -201,6 +206,7 @@ Partial Public Class Form1
                 ElseBoxD1.Text = .SelectedPath
             End If
         End With
+        MyFolderDiag.Dispose()
 
     End Sub
 
@@ -268,7 +274,10 @@ Partial Public Class Form1
 
                     Try
                         Dim ImaingD As System.Drawing.Image = Nothing
-                        ImaingD = RectFrame(System.Drawing.Image.FromFile(fi.FullName), TrackBarD1.Value, Drawing2D.InterpolationMode.HighQualityBicubic)
+                        ' The original is released before the save, so it can be saved over.
+                        Dim OriginalD As System.Drawing.Image = System.Drawing.Image.FromFile(fi.FullName)
+                        ImaingD = RectFrame(OriginalD, TrackBarD1.Value, Drawing2D.InterpolationMode.HighQualityBicubic)
+                        OriginalD.Dispose()
 
                         If ComboBoxD2.SelectedIndex = 1 Then
                             ImaingD.Save(TargetD, System.Drawing.Imaging.ImageFormat.Bmp)
@@ -279,6 +288,7 @@ Partial Public Class Form1
                         ElseIf ComboBoxD2.SelectedIndex = 4 Then
                             ImaingD.Save(TargetD, System.Drawing.Imaging.ImageFormat.Tiff)
                         End If
+                        ImaingD.Dispose()
 
                         ' Count rises only when the save did not throw, so failed files are left
                         ' out of the total without notice.
@@ -326,11 +336,13 @@ Partial Public Class Form1
                 myFNameE = openDialog.FileName
                 myFPathE = System.IO.Path.GetFullPath(openDialog.FileName)
 
-                LabelE2.Text = "Original sample image: " & System.Drawing.Image.FromFile(myFNameE).Width & " x " & System.Drawing.Image.FromFile(myFNameE).Height
+                Dim sampleE As System.Drawing.Image = System.Drawing.Image.FromFile(myFNameE)
+                LabelE2.Text = "Original sample image: " & sampleE.Width & " x " & sampleE.Height
 
                 ' The scroll bar ranges follow the image size, so the watermark position moves
-                ' across the image's pixels.
-                imgE = System.Drawing.Image.FromFile(myFNameE) : HScrollBarE1.Maximum = imgE.Width : VScrollBarE1.Maximum = imgE.Height
+                ' across the image's pixels. The sample it replaces is disposed.
+                If Not IsNothing(imgE) Then imgE.Dispose()
+                imgE = sampleE : HScrollBarE1.Maximum = imgE.Width : VScrollBarE1.Maximum = imgE.Height
 
                 ' The track bar value is used as the alpha channel on a 0 to 255 scale, so the cap
                 ' of 100 gives about 39% opacity (100 / 255).
@@ -342,7 +354,8 @@ Partial Public Class Form1
                     FontE = New Font(ComboBoxE4.Text, SizeE)
                 End If
 
-                PictureBoxE1.Image = Rescale(WatermarQ(imgE, wTextBoxE1.Text, FontE, BrushE, HScrollBarE1.Value, VScrollBarE1.Value, ComboBoxE5.Text, Drawing2D.InterpolationMode.HighQualityBicubic), PictureBoxE1.Width, PictureBoxE1.Height, Drawing2D.InterpolationMode.HighQualityBicubic)
+                ShowPreview(PictureBoxE1, Rescale(WatermarQ(imgE, wTextBoxE1.Text, FontE, BrushE, HScrollBarE1.Value, VScrollBarE1.Value, ComboBoxE5.Text, Drawing2D.InterpolationMode.HighQualityBicubic), PictureBoxE1.Width, PictureBoxE1.Height, Drawing2D.InterpolationMode.HighQualityBicubic))
+                BrushE.Dispose() : FontE.Dispose()
                 LabelE3.Text = "Watermark test at " & HScrollBarE1.Value & " ," & VScrollBarE1.Value
 
             Catch fnfe As System.IO.FileNotFoundException
@@ -351,9 +364,14 @@ Partial Public Class Form1
             Catch flex As System.IO.FileLoadException
                 MsgBox(AppTitle & " cannot load the selected file.")
                 LabelE2.Text = ""
+            Catch oom As OutOfMemoryException
+                ' Image.FromFile reports a file that is not a readable image this way.
+                MsgBox(AppTitle & " cannot load the selected file.")
+                LabelE2.Text = ""
             Catch ex As Exception
                 LabelE2.Text = ""
             End Try
+            openDialog.Dispose()
         ElseIf ComboBoxE0.SelectedIndex = 2 Then
             Form2.Show()
             If Form2LBox1.Text = "" Or Form2TBox1.Text = "" Then
@@ -392,6 +410,7 @@ Partial Public Class Form1
             graph.DrawString(wText, wFont, wBrush, H, V)
             'Draws the text watermark at the given position...
             graph.InterpolationMode = Quality
+            graph.Dispose() : ret_image.Dispose()
             'Returns the created image...
             Return bmp
         End If
@@ -425,7 +444,8 @@ Partial Public Class Form1
                     FontE = New Font(ComboBoxE4.Text, SizeE)
                 End If
 
-                PictureBoxE1.Image = Rescale(WatermarQ(imgE, wTextBoxE1.Text, FontE, BrushE, HScrollBarE1.Value, VScrollBarE1.Value, ComboBoxE5.Text, Drawing2D.InterpolationMode.HighQualityBicubic), PictureBoxE1.Width, PictureBoxE1.Height, Drawing2D.InterpolationMode.HighQualityBicubic)
+                ShowPreview(PictureBoxE1, Rescale(WatermarQ(imgE, wTextBoxE1.Text, FontE, BrushE, HScrollBarE1.Value, VScrollBarE1.Value, ComboBoxE5.Text, Drawing2D.InterpolationMode.HighQualityBicubic), PictureBoxE1.Width, PictureBoxE1.Height, Drawing2D.InterpolationMode.HighQualityBicubic))
+                BrushE.Dispose() : FontE.Dispose()
                 LabelE3.Text = "Watermark test at " & HScrollBarE1.Value & " ," & VScrollBarE1.Value
 
             Catch ex As Exception
@@ -450,7 +470,8 @@ Partial Public Class Form1
                     FontE = New Font(ComboBoxE4.Text, SizeE)
                 End If
 
-                PictureBoxE1.Image = Rescale(WatermarQ(imgE, wTextBoxE1.Text, FontE, BrushE, HScrollBarE1.Value, VScrollBarE1.Value, ComboBoxE5.Text, Drawing2D.InterpolationMode.HighQualityBicubic), PictureBoxE1.Width, PictureBoxE1.Height, Drawing2D.InterpolationMode.HighQualityBicubic)
+                ShowPreview(PictureBoxE1, Rescale(WatermarQ(imgE, wTextBoxE1.Text, FontE, BrushE, HScrollBarE1.Value, VScrollBarE1.Value, ComboBoxE5.Text, Drawing2D.InterpolationMode.HighQualityBicubic), PictureBoxE1.Width, PictureBoxE1.Height, Drawing2D.InterpolationMode.HighQualityBicubic))
+                BrushE.Dispose() : FontE.Dispose()
                 LabelE3.Text = "Watermark test at " & HScrollBarE1.Value & " ," & VScrollBarE1.Value
 
             Catch ex As Exception
@@ -476,7 +497,8 @@ Partial Public Class Form1
                         FontE = New Font(ComboBoxE4.Text, SizeE)
                     End If
 
-                    PictureBoxE1.Image = Rescale(WatermarQ(imgE, wTextBoxE1.Text, FontE, BrushE, HScrollBarE1.Value, VScrollBarE1.Value, ComboBoxE5.Text, Drawing2D.InterpolationMode.HighQualityBicubic), PictureBoxE1.Width, PictureBoxE1.Height, Drawing2D.InterpolationMode.HighQualityBicubic)
+                    ShowPreview(PictureBoxE1, Rescale(WatermarQ(imgE, wTextBoxE1.Text, FontE, BrushE, HScrollBarE1.Value, VScrollBarE1.Value, ComboBoxE5.Text, Drawing2D.InterpolationMode.HighQualityBicubic), PictureBoxE1.Width, PictureBoxE1.Height, Drawing2D.InterpolationMode.HighQualityBicubic))
+                    BrushE.Dispose() : FontE.Dispose()
 
                 Catch ex As Exception
 
@@ -501,7 +523,8 @@ Partial Public Class Form1
                         FontE = New Font(ComboBoxE4.Text, SizeE)
                     End If
 
-                    PictureBoxE1.Image = Rescale(WatermarQ(imgE, wTextBoxE1.Text, FontE, BrushE, HScrollBarE1.Value, VScrollBarE1.Value, ComboBoxE5.Text, Drawing2D.InterpolationMode.HighQualityBicubic), PictureBoxE1.Width, PictureBoxE1.Height, Drawing2D.InterpolationMode.HighQualityBicubic)
+                    ShowPreview(PictureBoxE1, Rescale(WatermarQ(imgE, wTextBoxE1.Text, FontE, BrushE, HScrollBarE1.Value, VScrollBarE1.Value, ComboBoxE5.Text, Drawing2D.InterpolationMode.HighQualityBicubic), PictureBoxE1.Width, PictureBoxE1.Height, Drawing2D.InterpolationMode.HighQualityBicubic))
+                    BrushE.Dispose() : FontE.Dispose()
 
                 Catch ex As Exception
 
@@ -545,7 +568,8 @@ Partial Public Class Form1
                         FontE = New Font(ComboBoxE4.Text, SizeE)
                     End If
 
-                    PictureBoxE1.Image = Rescale(WatermarQ(imgE, wTextBoxE1.Text, FontE, BrushE, HScrollBarE1.Value, VScrollBarE1.Value, ComboBoxE5.Text, Drawing2D.InterpolationMode.HighQualityBicubic), PictureBoxE1.Width, PictureBoxE1.Height, Drawing2D.InterpolationMode.HighQualityBicubic)
+                    ShowPreview(PictureBoxE1, Rescale(WatermarQ(imgE, wTextBoxE1.Text, FontE, BrushE, HScrollBarE1.Value, VScrollBarE1.Value, ComboBoxE5.Text, Drawing2D.InterpolationMode.HighQualityBicubic), PictureBoxE1.Width, PictureBoxE1.Height, Drawing2D.InterpolationMode.HighQualityBicubic))
+                    BrushE.Dispose() : FontE.Dispose()
 
                 Catch ex As Exception
 

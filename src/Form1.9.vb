@@ -44,7 +44,8 @@ Partial Public Class Form1
                 End If
 
                 ' Make a watermark.
-                Me.PictureBoxE1.Image = Rescale(WatermarQ(imgE, wTextBoxE1.Text, FontE, BrushE, HScrollBarE1.Value, VScrollBarE1.Value, ComboBoxE5.Text, System.Drawing.Drawing2D.InterpolationMode.HighQualityBicubic), PictureBoxE1.Width, PictureBoxE1.Height, System.Drawing.Drawing2D.InterpolationMode.HighQualityBicubic)
+                ShowPreview(Me.PictureBoxE1, Rescale(WatermarQ(imgE, wTextBoxE1.Text, FontE, BrushE, HScrollBarE1.Value, VScrollBarE1.Value, ComboBoxE5.Text, System.Drawing.Drawing2D.InterpolationMode.HighQualityBicubic), PictureBoxE1.Width, PictureBoxE1.Height, System.Drawing.Drawing2D.InterpolationMode.HighQualityBicubic))
+                BrushE.Dispose() : FontE.Dispose()
             Catch ex As Exception
             End Try
         End If
@@ -70,7 +71,8 @@ Partial Public Class Form1
                 End If
 
                 ' Make a watermark.
-                Me.PictureBoxE1.Image = Rescale(WatermarQ(imgE, wTextBoxE1.Text, FontE, BrushE, HScrollBarE1.Value, VScrollBarE1.Value, ComboBoxE5.Text, System.Drawing.Drawing2D.InterpolationMode.HighQualityBicubic), PictureBoxE1.Width, PictureBoxE1.Height, System.Drawing.Drawing2D.InterpolationMode.HighQualityBicubic)
+                ShowPreview(Me.PictureBoxE1, Rescale(WatermarQ(imgE, wTextBoxE1.Text, FontE, BrushE, HScrollBarE1.Value, VScrollBarE1.Value, ComboBoxE5.Text, System.Drawing.Drawing2D.InterpolationMode.HighQualityBicubic), PictureBoxE1.Width, PictureBoxE1.Height, System.Drawing.Drawing2D.InterpolationMode.HighQualityBicubic))
+                BrushE.Dispose() : FontE.Dispose()
             Catch ex As Exception
             End Try
         End If
@@ -95,7 +97,8 @@ Partial Public Class Form1
                 End If
 
                 ' Make a watermark.
-                Me.PictureBoxE1.Image = Rescale(WatermarQ(imgE, wTextBoxE1.Text, FontE, BrushE, HScrollBarE1.Value, VScrollBarE1.Value, ComboBoxE5.Text, System.Drawing.Drawing2D.InterpolationMode.HighQualityBicubic), PictureBoxE1.Width, PictureBoxE1.Height, System.Drawing.Drawing2D.InterpolationMode.HighQualityBicubic)
+                ShowPreview(Me.PictureBoxE1, Rescale(WatermarQ(imgE, wTextBoxE1.Text, FontE, BrushE, HScrollBarE1.Value, VScrollBarE1.Value, ComboBoxE5.Text, System.Drawing.Drawing2D.InterpolationMode.HighQualityBicubic), PictureBoxE1.Width, PictureBoxE1.Height, System.Drawing.Drawing2D.InterpolationMode.HighQualityBicubic))
+                BrushE.Dispose() : FontE.Dispose()
             Catch ex As Exception
             End Try
         End If
@@ -121,7 +124,8 @@ Partial Public Class Form1
                 End If
 
                 ' Make a watermark.
-                Me.PictureBoxE1.Image = Rescale(WatermarQ(imgE, wTextBoxE1.Text, FontE, BrushE, HScrollBarE1.Value, VScrollBarE1.Value, ComboBoxE5.Text, System.Drawing.Drawing2D.InterpolationMode.HighQualityBicubic), PictureBoxE1.Width, PictureBoxE1.Height, System.Drawing.Drawing2D.InterpolationMode.HighQualityBicubic)
+                ShowPreview(Me.PictureBoxE1, Rescale(WatermarQ(imgE, wTextBoxE1.Text, FontE, BrushE, HScrollBarE1.Value, VScrollBarE1.Value, ComboBoxE5.Text, System.Drawing.Drawing2D.InterpolationMode.HighQualityBicubic), PictureBoxE1.Width, PictureBoxE1.Height, System.Drawing.Drawing2D.InterpolationMode.HighQualityBicubic))
+                BrushE.Dispose() : FontE.Dispose()
             Catch ex As Exception
             End Try
         End If
@@ -434,6 +438,7 @@ Partial Public Class Form1
             ' BackColorChanged. Cancel leaves both the colour and the preview untouched.
             Me.ColorBoxE1.BackColor = MyColorDialog.Color
         End If
+        MyColorDialog.Dispose()
     End Sub
 
     Private Sub SampleButtonE1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SampleButtonE1.Click
@@ -446,10 +451,13 @@ Partial Public Class Form1
             myFPathE = Path.GetFullPath(FileBoxE1.Text)
 
             ' Shows the sample's pixel size, e.g. "Original sample image: 800 x 600".
-            LabelE2.Text = "Original sample image: " & (Image.FromFile(myFNameE)).Width & " x " & (Image.FromFile(myFNameE)).Height
+            Dim sampleE As Image = Image.FromFile(myFNameE)
+            LabelE2.Text = "Original sample image: " & sampleE.Width & " x " & sampleE.Height
 
-            ' imgE is the loaded sample that every later redraw starts from.
-            imgE = Image.FromFile(myFNameE)
+            ' imgE is the loaded sample that every later redraw starts from. The sample it
+            ' replaces is disposed.
+            If Not IsNothing(imgE) Then imgE.Dispose()
+            imgE = sampleE
             ' The scroll bars give the watermark position in pixels of the loaded image. Setting
             ' Maximum below the current Value pulls Value down to the new Maximum. The user can
             ' scroll only to Maximum - LargeChange + 1; for an 800-pixel-wide image with
@@ -469,7 +477,8 @@ Partial Public Class Form1
             End If
 
             ' Make the watermark.
-            Me.PictureBoxE1.Image = Rescale(WatermarQ(imgE, wTextBoxE1.Text, FontE, BrushE, HScrollBarE1.Value, VScrollBarE1.Value, ComboBoxE5.Text, System.Drawing.Drawing2D.InterpolationMode.HighQualityBicubic), PictureBoxE1.Width, PictureBoxE1.Height, System.Drawing.Drawing2D.InterpolationMode.HighQualityBicubic)
+            ShowPreview(Me.PictureBoxE1, Rescale(WatermarQ(imgE, wTextBoxE1.Text, FontE, BrushE, HScrollBarE1.Value, VScrollBarE1.Value, ComboBoxE5.Text, System.Drawing.Drawing2D.InterpolationMode.HighQualityBicubic), PictureBoxE1.Width, PictureBoxE1.Height, System.Drawing.Drawing2D.InterpolationMode.HighQualityBicubic))
+            BrushE.Dispose() : FontE.Dispose()
             ' Reached only when drawing succeeded, so the position shown matches the preview.
             LabelE3.Text = "Watermark test at " & HScrollBarE1.Value & " ," & VScrollBarE1.Value
         Catch ex As IO.FileNotFoundException
@@ -478,6 +487,10 @@ Partial Public Class Form1
             MsgBox(AppTitle & " cannot locate the selected file.", vbOKOnly, Nothing)
             LabelE2.Text = ""
         Catch ex As IO.FileLoadException
+            MsgBox(AppTitle & " cannot load the selected file.", vbOKOnly, Nothing)
+            LabelE2.Text = ""
+        Catch ex As OutOfMemoryException
+            ' Image.FromFile reports a file that is not a readable image this way.
             MsgBox(AppTitle & " cannot load the selected file.", vbOKOnly, Nothing)
             LabelE2.Text = ""
         Catch ex As Exception

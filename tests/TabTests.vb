@@ -150,6 +150,9 @@ Public Class TabTests
                 Raise(Main, "SampleButtonE1_Click")
                 Assert.Equal("Original sample image: 40 x 30", Main.LabelE2.Text)
                 Assert.Equal("Watermark test at 0 ,0", Main.LabelE3.Text)
+                Dim first As Image = Main.PictureBoxE1.Image
+                Raise(Main, "TrackBarE1_Scroll")
+                Assert.Throws(Of ArgumentException)(Function() first.Width)
 
                 Dim folder As String = Directory.CreateDirectory(Path.Combine(Root, "marked")).FullName
                 Main.ComboBoxE2.SelectedIndex = 3
