@@ -233,7 +233,7 @@ Partial Public Class Form1
 
                         ' The original is released before the save, so it can be saved over.
                         Dim original As Image = Image.FromFile(info1.FullName)
-                        MyImage = WatermarQ(original, wTextBoxE1.Text, FontE, BrushE, HScrollBarE1.Value, VScrollBarE1.Value, CInt(ComboBoxE5.Text), InterpolationMode.HighQualityBicubic)
+                        MyImage = Watermark(original, wTextBoxE1.Text, FontE, BrushE, HScrollBarE1.Value, VScrollBarE1.Value, CInt(ComboBoxE5.Text), InterpolationMode.HighQualityBicubic)
                         original.Dispose() : BrushE.Dispose() : FontE.Dispose()
 
                         If ComboBoxE2.SelectedIndex = 1 Then                   '".bmp"

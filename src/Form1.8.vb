@@ -273,22 +273,22 @@ Partial Public Class Form1
                     End If
 
                     Try
-                        Dim ImaingD As System.Drawing.Image = Nothing
+                        Dim ImageD As System.Drawing.Image = Nothing
                         ' The original is released before the save, so it can be saved over.
                         Dim OriginalD As System.Drawing.Image = System.Drawing.Image.FromFile(fi.FullName)
-                        ImaingD = RectFrame(OriginalD, TrackBarD1.Value, Drawing2D.InterpolationMode.HighQualityBicubic)
+                        ImageD = RectFrame(OriginalD, TrackBarD1.Value, Drawing2D.InterpolationMode.HighQualityBicubic)
                         OriginalD.Dispose()
 
                         If ComboBoxD2.SelectedIndex = 1 Then
-                            ImaingD.Save(TargetD, System.Drawing.Imaging.ImageFormat.Bmp)
+                            ImageD.Save(TargetD, System.Drawing.Imaging.ImageFormat.Bmp)
                         ElseIf ComboBoxD2.SelectedIndex = 2 Then
-                            ImaingD.Save(TargetD, System.Drawing.Imaging.ImageFormat.Jpeg)
+                            ImageD.Save(TargetD, System.Drawing.Imaging.ImageFormat.Jpeg)
                         ElseIf ComboBoxD2.SelectedIndex = 3 Then
-                            ImaingD.Save(TargetD, System.Drawing.Imaging.ImageFormat.Png)
+                            ImageD.Save(TargetD, System.Drawing.Imaging.ImageFormat.Png)
                         ElseIf ComboBoxD2.SelectedIndex = 4 Then
-                            ImaingD.Save(TargetD, System.Drawing.Imaging.ImageFormat.Tiff)
+                            ImageD.Save(TargetD, System.Drawing.Imaging.ImageFormat.Tiff)
                         End If
-                        ImaingD.Dispose()
+                        ImageD.Dispose()
 
                         ' Count rises only when the save did not throw, so failed files are left
                         ' out of the total without notice.
@@ -354,7 +354,7 @@ Partial Public Class Form1
                     FontE = New Font(ComboBoxE4.Text, SizeE)
                 End If
 
-                ShowPreview(PictureBoxE1, Rescale(WatermarQ(imgE, wTextBoxE1.Text, FontE, BrushE, HScrollBarE1.Value, VScrollBarE1.Value, ComboBoxE5.Text, Drawing2D.InterpolationMode.HighQualityBicubic), PictureBoxE1.Width, PictureBoxE1.Height, Drawing2D.InterpolationMode.HighQualityBicubic))
+                ShowPreview(PictureBoxE1, Rescale(Watermark(imgE, wTextBoxE1.Text, FontE, BrushE, HScrollBarE1.Value, VScrollBarE1.Value, ComboBoxE5.Text, Drawing2D.InterpolationMode.HighQualityBicubic), PictureBoxE1.Width, PictureBoxE1.Height, Drawing2D.InterpolationMode.HighQualityBicubic))
                 BrushE.Dispose() : FontE.Dispose()
                 LabelE3.Text = "Watermark test at " & HScrollBarE1.Value & " ," & VScrollBarE1.Value
 
@@ -393,7 +393,7 @@ Partial Public Class Form1
     ''' Draws on a copy of Source, so the stored image stays unmarked and can be redrawn at each new
     ''' position. A missing Source throws.
     ''' </summary>
-    Private Function WatermarQ(ByVal Source As System.Drawing.Image, ByVal wText As String, ByVal wFont As Font, _
+    Private Function Watermark(ByVal Source As System.Drawing.Image, ByVal wText As String, ByVal wFont As Font, _
                ByVal wBrush As Brush, ByVal H As Integer, ByVal V As Integer, ByVal fSize As Integer, _
                Optional ByVal Quality As System.Drawing.Drawing2D.InterpolationMode = Drawing2D.InterpolationMode.HighQualityBicubic) As System.Drawing.Image
         'This function watermarks an image with a custom message watermark. The bycubic interpolation is set to high by default. 
@@ -444,7 +444,7 @@ Partial Public Class Form1
                     FontE = New Font(ComboBoxE4.Text, SizeE)
                 End If
 
-                ShowPreview(PictureBoxE1, Rescale(WatermarQ(imgE, wTextBoxE1.Text, FontE, BrushE, HScrollBarE1.Value, VScrollBarE1.Value, ComboBoxE5.Text, Drawing2D.InterpolationMode.HighQualityBicubic), PictureBoxE1.Width, PictureBoxE1.Height, Drawing2D.InterpolationMode.HighQualityBicubic))
+                ShowPreview(PictureBoxE1, Rescale(Watermark(imgE, wTextBoxE1.Text, FontE, BrushE, HScrollBarE1.Value, VScrollBarE1.Value, ComboBoxE5.Text, Drawing2D.InterpolationMode.HighQualityBicubic), PictureBoxE1.Width, PictureBoxE1.Height, Drawing2D.InterpolationMode.HighQualityBicubic))
                 BrushE.Dispose() : FontE.Dispose()
                 LabelE3.Text = "Watermark test at " & HScrollBarE1.Value & " ," & VScrollBarE1.Value
 
@@ -470,7 +470,7 @@ Partial Public Class Form1
                     FontE = New Font(ComboBoxE4.Text, SizeE)
                 End If
 
-                ShowPreview(PictureBoxE1, Rescale(WatermarQ(imgE, wTextBoxE1.Text, FontE, BrushE, HScrollBarE1.Value, VScrollBarE1.Value, ComboBoxE5.Text, Drawing2D.InterpolationMode.HighQualityBicubic), PictureBoxE1.Width, PictureBoxE1.Height, Drawing2D.InterpolationMode.HighQualityBicubic))
+                ShowPreview(PictureBoxE1, Rescale(Watermark(imgE, wTextBoxE1.Text, FontE, BrushE, HScrollBarE1.Value, VScrollBarE1.Value, ComboBoxE5.Text, Drawing2D.InterpolationMode.HighQualityBicubic), PictureBoxE1.Width, PictureBoxE1.Height, Drawing2D.InterpolationMode.HighQualityBicubic))
                 BrushE.Dispose() : FontE.Dispose()
                 LabelE3.Text = "Watermark test at " & HScrollBarE1.Value & " ," & VScrollBarE1.Value
 
@@ -497,7 +497,7 @@ Partial Public Class Form1
                         FontE = New Font(ComboBoxE4.Text, SizeE)
                     End If
 
-                    ShowPreview(PictureBoxE1, Rescale(WatermarQ(imgE, wTextBoxE1.Text, FontE, BrushE, HScrollBarE1.Value, VScrollBarE1.Value, ComboBoxE5.Text, Drawing2D.InterpolationMode.HighQualityBicubic), PictureBoxE1.Width, PictureBoxE1.Height, Drawing2D.InterpolationMode.HighQualityBicubic))
+                    ShowPreview(PictureBoxE1, Rescale(Watermark(imgE, wTextBoxE1.Text, FontE, BrushE, HScrollBarE1.Value, VScrollBarE1.Value, ComboBoxE5.Text, Drawing2D.InterpolationMode.HighQualityBicubic), PictureBoxE1.Width, PictureBoxE1.Height, Drawing2D.InterpolationMode.HighQualityBicubic))
                     BrushE.Dispose() : FontE.Dispose()
 
                 Catch ex As Exception
@@ -523,7 +523,7 @@ Partial Public Class Form1
                         FontE = New Font(ComboBoxE4.Text, SizeE)
                     End If
 
-                    ShowPreview(PictureBoxE1, Rescale(WatermarQ(imgE, wTextBoxE1.Text, FontE, BrushE, HScrollBarE1.Value, VScrollBarE1.Value, ComboBoxE5.Text, Drawing2D.InterpolationMode.HighQualityBicubic), PictureBoxE1.Width, PictureBoxE1.Height, Drawing2D.InterpolationMode.HighQualityBicubic))
+                    ShowPreview(PictureBoxE1, Rescale(Watermark(imgE, wTextBoxE1.Text, FontE, BrushE, HScrollBarE1.Value, VScrollBarE1.Value, ComboBoxE5.Text, Drawing2D.InterpolationMode.HighQualityBicubic), PictureBoxE1.Width, PictureBoxE1.Height, Drawing2D.InterpolationMode.HighQualityBicubic))
                     BrushE.Dispose() : FontE.Dispose()
 
                 Catch ex As Exception
@@ -568,7 +568,7 @@ Partial Public Class Form1
                         FontE = New Font(ComboBoxE4.Text, SizeE)
                     End If
 
-                    ShowPreview(PictureBoxE1, Rescale(WatermarQ(imgE, wTextBoxE1.Text, FontE, BrushE, HScrollBarE1.Value, VScrollBarE1.Value, ComboBoxE5.Text, Drawing2D.InterpolationMode.HighQualityBicubic), PictureBoxE1.Width, PictureBoxE1.Height, Drawing2D.InterpolationMode.HighQualityBicubic))
+                    ShowPreview(PictureBoxE1, Rescale(Watermark(imgE, wTextBoxE1.Text, FontE, BrushE, HScrollBarE1.Value, VScrollBarE1.Value, ComboBoxE5.Text, Drawing2D.InterpolationMode.HighQualityBicubic), PictureBoxE1.Width, PictureBoxE1.Height, Drawing2D.InterpolationMode.HighQualityBicubic))
                     BrushE.Dispose() : FontE.Dispose()
 
                 Catch ex As Exception

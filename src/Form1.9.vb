@@ -44,7 +44,7 @@ Partial Public Class Form1
                 End If
 
                 ' Make a watermark.
-                ShowPreview(Me.PictureBoxE1, Rescale(WatermarQ(imgE, wTextBoxE1.Text, FontE, BrushE, HScrollBarE1.Value, VScrollBarE1.Value, ComboBoxE5.Text, System.Drawing.Drawing2D.InterpolationMode.HighQualityBicubic), PictureBoxE1.Width, PictureBoxE1.Height, System.Drawing.Drawing2D.InterpolationMode.HighQualityBicubic))
+                ShowPreview(Me.PictureBoxE1, Rescale(Watermark(imgE, wTextBoxE1.Text, FontE, BrushE, HScrollBarE1.Value, VScrollBarE1.Value, ComboBoxE5.Text, System.Drawing.Drawing2D.InterpolationMode.HighQualityBicubic), PictureBoxE1.Width, PictureBoxE1.Height, System.Drawing.Drawing2D.InterpolationMode.HighQualityBicubic))
                 BrushE.Dispose() : FontE.Dispose()
             Catch ex As Exception
             End Try
@@ -71,7 +71,7 @@ Partial Public Class Form1
                 End If
 
                 ' Make a watermark.
-                ShowPreview(Me.PictureBoxE1, Rescale(WatermarQ(imgE, wTextBoxE1.Text, FontE, BrushE, HScrollBarE1.Value, VScrollBarE1.Value, ComboBoxE5.Text, System.Drawing.Drawing2D.InterpolationMode.HighQualityBicubic), PictureBoxE1.Width, PictureBoxE1.Height, System.Drawing.Drawing2D.InterpolationMode.HighQualityBicubic))
+                ShowPreview(Me.PictureBoxE1, Rescale(Watermark(imgE, wTextBoxE1.Text, FontE, BrushE, HScrollBarE1.Value, VScrollBarE1.Value, ComboBoxE5.Text, System.Drawing.Drawing2D.InterpolationMode.HighQualityBicubic), PictureBoxE1.Width, PictureBoxE1.Height, System.Drawing.Drawing2D.InterpolationMode.HighQualityBicubic))
                 BrushE.Dispose() : FontE.Dispose()
             Catch ex As Exception
             End Try
@@ -97,7 +97,7 @@ Partial Public Class Form1
                 End If
 
                 ' Make a watermark.
-                ShowPreview(Me.PictureBoxE1, Rescale(WatermarQ(imgE, wTextBoxE1.Text, FontE, BrushE, HScrollBarE1.Value, VScrollBarE1.Value, ComboBoxE5.Text, System.Drawing.Drawing2D.InterpolationMode.HighQualityBicubic), PictureBoxE1.Width, PictureBoxE1.Height, System.Drawing.Drawing2D.InterpolationMode.HighQualityBicubic))
+                ShowPreview(Me.PictureBoxE1, Rescale(Watermark(imgE, wTextBoxE1.Text, FontE, BrushE, HScrollBarE1.Value, VScrollBarE1.Value, ComboBoxE5.Text, System.Drawing.Drawing2D.InterpolationMode.HighQualityBicubic), PictureBoxE1.Width, PictureBoxE1.Height, System.Drawing.Drawing2D.InterpolationMode.HighQualityBicubic))
                 BrushE.Dispose() : FontE.Dispose()
             Catch ex As Exception
             End Try
@@ -124,7 +124,7 @@ Partial Public Class Form1
                 End If
 
                 ' Make a watermark.
-                ShowPreview(Me.PictureBoxE1, Rescale(WatermarQ(imgE, wTextBoxE1.Text, FontE, BrushE, HScrollBarE1.Value, VScrollBarE1.Value, ComboBoxE5.Text, System.Drawing.Drawing2D.InterpolationMode.HighQualityBicubic), PictureBoxE1.Width, PictureBoxE1.Height, System.Drawing.Drawing2D.InterpolationMode.HighQualityBicubic))
+                ShowPreview(Me.PictureBoxE1, Rescale(Watermark(imgE, wTextBoxE1.Text, FontE, BrushE, HScrollBarE1.Value, VScrollBarE1.Value, ComboBoxE5.Text, System.Drawing.Drawing2D.InterpolationMode.HighQualityBicubic), PictureBoxE1.Width, PictureBoxE1.Height, System.Drawing.Drawing2D.InterpolationMode.HighQualityBicubic))
                 BrushE.Dispose() : FontE.Dispose()
             Catch ex As Exception
             End Try
@@ -477,7 +477,7 @@ Partial Public Class Form1
             End If
 
             ' Make the watermark.
-            ShowPreview(Me.PictureBoxE1, Rescale(WatermarQ(imgE, wTextBoxE1.Text, FontE, BrushE, HScrollBarE1.Value, VScrollBarE1.Value, ComboBoxE5.Text, System.Drawing.Drawing2D.InterpolationMode.HighQualityBicubic), PictureBoxE1.Width, PictureBoxE1.Height, System.Drawing.Drawing2D.InterpolationMode.HighQualityBicubic))
+            ShowPreview(Me.PictureBoxE1, Rescale(Watermark(imgE, wTextBoxE1.Text, FontE, BrushE, HScrollBarE1.Value, VScrollBarE1.Value, ComboBoxE5.Text, System.Drawing.Drawing2D.InterpolationMode.HighQualityBicubic), PictureBoxE1.Width, PictureBoxE1.Height, System.Drawing.Drawing2D.InterpolationMode.HighQualityBicubic))
             BrushE.Dispose() : FontE.Dispose()
             ' Reached only when drawing succeeded, so the position shown matches the preview.
             LabelE3.Text = "Watermark test at " & HScrollBarE1.Value & " ," & VScrollBarE1.Value
