@@ -9,13 +9,13 @@ Partial Public Class Form1
 
     Private Sub TimerE2_Tick(sender As Object, e As EventArgs) Handles TimerE2.Tick
 
-        Dim text1, text2, text3 As Integer
+        Dim step1, step2, step3 As Integer
 
         'are all settings are provided properly?
         If ComboBoxE4.SelectedIndex = 0 Then 'means no font selected
-            text1 = 0
+            step1 = 0
         Else
-            text1 = 1       'font size and style are entered
+            step1 = 1       'font size and style are entered
         End If
 
         ' CInt is reached only after both numeric and integer checks pass, so text like "abc" or
@@ -23,26 +23,26 @@ Partial Public Class Form1
         If IsNumeric(ComboBoxE5.Text) = True Then
             If IsInteger(ComboBoxE5.Text) = True Then
                 If CInt(ComboBoxE5.Text) >= 1 Then
-                    text2 = 1       'size is entered
+                    step2 = 1       'size is entered
                 Else
-                    text2 = 0
+                    step2 = 0
                 End If
             Else
-                text2 = 0
+                step2 = 0
             End If
         Else
-            text2 = 0
+            step2 = 0
         End If
 
         'watermark message could be only one letter!
         If wTextBoxE1.Text <> "" Then
-            text3 = 1       'Text is entered
+            step3 = 1       'Text is entered
         Else
-            text3 = 0
+            step3 = 0
         End If
 
         ' The position and opacity group is shown only when font, size and text are all valid.
-        If text1 = 1 And text2 = 1 And text3 = 1 Then
+        If step1 = 1 And step2 = 1 And step3 = 1 Then
             GroupBoxE2.Visible = True
         Else
             GroupBoxE2.Visible = False
@@ -157,7 +157,7 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub DropBoxE1_DragDrop(sender As Object, e As DragEventArgs) Handles DropBoxE1.DragDrop
 
-        Dim FileElse, Filename1, Filethumbnail1, Filepath1 As String          'Create string based on dragged-in file name
+        Dim Filefolder1, Filename1, Fileextension1, Filepath1 As String          'Create string based on dragged-in file name
         Dim aryFiles As Array
         aryFiles = e.Data.GetData(DataFormats.FileDrop)   'Check and process if file is dragged in
         Dim counter As Integer
@@ -165,31 +165,31 @@ Partial Public Class Form1
 
         Dim info1 As System.IO.FileInfo
 
-        Dim iii As Integer
-        For iii = 0 To aryFiles.Length - 1
+        Dim i As Integer
+        For i = 0 To aryFiles.Length - 1
 
-            info1 = New System.IO.FileInfo(aryFiles(iii))
+            info1 = New System.IO.FileInfo(aryFiles(i))
             ' Dropped folders are skipped, not searched for images.
             If (info1.Attributes And System.IO.FileAttributes.Directory) <> System.IO.FileAttributes.Directory Then
                 ' Only these extensions are processed, in upper or lower case. Other files are
                 ' skipped without being counted.
                 If (LCase(info1.Extension) = ".bmp") Or (LCase(info1.Extension) = ".jpg") Or (LCase(info1.Extension) = ".jpeg") Or (LCase(info1.Extension) = ".png") Or (LCase(info1.Extension) = ".tif") Or (LCase(info1.Extension) = ".tiff") Then
-                    FileElse = info1.DirectoryName
+                    Filefolder1 = info1.DirectoryName
                     If ComboBoxE2.SelectedIndex = 1 Then         '".bmp"
                         Filename1 = Path.GetFileNameWithoutExtension(info1.FullName)
-                        Filethumbnail1 = ".bmp"
+                        Fileextension1 = ".bmp"
 
                     ElseIf ComboBoxE2.SelectedIndex = 2 Then         '".jpg"
                         Filename1 = Path.GetFileNameWithoutExtension(info1.FullName)
-                        Filethumbnail1 = ".jpg"
+                        Fileextension1 = ".jpg"
 
                     ElseIf ComboBoxE2.SelectedIndex = 3 Then         '".png"
                         Filename1 = Path.GetFileNameWithoutExtension(info1.FullName)
-                        Filethumbnail1 = ".png"
+                        Fileextension1 = ".png"
 
                     ElseIf ComboBoxE2.SelectedIndex = 4 Then         '".tif"
                         Filename1 = Path.GetFileNameWithoutExtension(info1.FullName)
-                        Filethumbnail1 = ".tif"
+                        Fileextension1 = ".tif"
                     Else
                         ' An output format index outside 1 to 4 ends the whole drop at once. Later
                         ' files are skipped and no message box appears.
@@ -204,13 +204,13 @@ Partial Public Class Form1
                         ' Only the base name is kept. Originals that share a base name, such as
                         ' a.jpg and a.png, or files from different folders, map to the same output
                         ' path.
-                        Filepath1 = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.Desktop), Filename1 & Filethumbnail1)
+                        Filepath1 = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.Desktop), Filename1 & Fileextension1)
                     ElseIf RadioButtonE2b.Checked = True Then
-                        Filepath1 = Path.Combine(ElseBoxE1.Text, Filename1 & Filethumbnail1)
+                        Filepath1 = Path.Combine(ElseBoxE1.Text, Filename1 & Fileextension1)
                     ElseIf RadioButtonE2c.Checked = True Then
                         ' For example, photo.jpg with suffix "_wm" and PNG output becomes
                         ' photo_wm.png in the same folder as the original.
-                        Filepath1 = Path.Combine(FileElse, Filename1 & SuffixBoxE1.Text & Filethumbnail1)
+                        Filepath1 = Path.Combine(Filefolder1, Filename1 & SuffixBoxE1.Text & Fileextension1)
                     End If
 
                     Try

@@ -206,14 +206,14 @@ Partial Public Class Form1
                         ' remaining dropped files are skipped and no count message appears.
                         Exit Sub
                     End If
-                    ' Despite its name, outdir holds the full output file path, built from
-                    ' whichever destination radio button is checked.
-                    Dim outdir As String = Nothing
-                    If Me.RadioButtonA2a.Checked = True Then outdir = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.Desktop), newfname & newext)
-                    If Me.RadioButtonA2b.Checked = True Then outdir = Path.Combine(Me.ElseBoxA1.Text, newfname & newext)
+                    ' outpath is the full output file path, built from whichever destination
+                    ' radio button is checked.
+                    Dim outpath As String = Nothing
+                    If Me.RadioButtonA2a.Checked = True Then outpath = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.Desktop), newfname & newext)
+                    If Me.RadioButtonA2b.Checked = True Then outpath = Path.Combine(Me.ElseBoxA1.Text, newfname & newext)
                     ' Example: C:\pics\a.png with suffix "_s" and JPEG format becomes
                     ' C:\pics\a_s.jpg. Desktop and folder outputs keep the bare name.
-                    If Me.RadioButtonA2c.Checked = True Then outdir = Path.Combine(indir, newfname & Me.SuffixBoxA1.Text & newext)
+                    If Me.RadioButtonA2c.Checked = True Then outpath = Path.Combine(indir, newfname & Me.SuffixBoxA1.Text & newext)
                     ' Any load, effect or save failure is swallowed per file. That file is simply
                     ' not counted, and the loop moves on.
                     Try
@@ -226,10 +226,10 @@ Partial Public Class Form1
                         If Me.ComboBoxA1.SelectedIndex = 3 Then img = Emphasize(original, Me.TrackBarA1.Value, Me.TrackBarA2.Value, Me.TrackBarA3.Value)
                         original.Dispose()
                         'and save it...
-                        If Me.ComboBoxA2.SelectedIndex = 1 Then img.Save(outdir, System.Drawing.Imaging.ImageFormat.Bmp)
-                        If Me.ComboBoxA2.SelectedIndex = 2 Then img.Save(outdir, System.Drawing.Imaging.ImageFormat.Jpeg)
-                        If Me.ComboBoxA2.SelectedIndex = 3 Then img.Save(outdir, System.Drawing.Imaging.ImageFormat.Png)
-                        If Me.ComboBoxA2.SelectedIndex = 4 Then img.Save(outdir, System.Drawing.Imaging.ImageFormat.Tiff)
+                        If Me.ComboBoxA2.SelectedIndex = 1 Then img.Save(outpath, System.Drawing.Imaging.ImageFormat.Bmp)
+                        If Me.ComboBoxA2.SelectedIndex = 2 Then img.Save(outpath, System.Drawing.Imaging.ImageFormat.Jpeg)
+                        If Me.ComboBoxA2.SelectedIndex = 3 Then img.Save(outpath, System.Drawing.Imaging.ImageFormat.Png)
+                        If Me.ComboBoxA2.SelectedIndex = 4 Then img.Save(outpath, System.Drawing.Imaging.ImageFormat.Tiff)
                         img.Dispose()
                         ' ct counts only files whose save returned without an exception.
                         ct = ct + 1
@@ -499,10 +499,10 @@ Partial Public Class Form1
                         ' file is saved or counted.
                         Exit Sub
                     End If
-                    Dim outdir As String = Nothing
-                    If Me.RadioButtonB2a.Checked = True Then outdir = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.Desktop), newfname & newext)
-                    If Me.RadioButtonB2b.Checked = True Then outdir = Path.Combine(Me.ElseBoxB1.Text, newfname & newext)
-                    If Me.RadioButtonB2c.Checked = True Then outdir = Path.Combine(indir, newfname & Me.SuffixBoxB1.Text & newext)
+                    Dim outpath As String = Nothing
+                    If Me.RadioButtonB2a.Checked = True Then outpath = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.Desktop), newfname & newext)
+                    If Me.RadioButtonB2b.Checked = True Then outpath = Path.Combine(Me.ElseBoxB1.Text, newfname & newext)
+                    If Me.RadioButtonB2c.Checked = True Then outpath = Path.Combine(indir, newfname & Me.SuffixBoxB1.Text & newext)
                     Try
                         'modify image...
                         Dim img As System.Drawing.Image = Nothing
@@ -511,10 +511,10 @@ Partial Public Class Form1
                         ' disposes the loaded original, so it can be saved over.
                         img = Rescale(System.Drawing.Image.FromFile(fInfo.FullName), CInt(Me.WidthBoxB1.Text), CInt(Me.HeightBoxB1.Text), System.Drawing.Drawing2D.InterpolationMode.HighQualityBicubic)
                         'and save it...
-                        If Me.ComboBoxB2.SelectedIndex = 1 Then img.Save(outdir, System.Drawing.Imaging.ImageFormat.Bmp)
-                        If Me.ComboBoxB2.SelectedIndex = 2 Then img.Save(outdir, System.Drawing.Imaging.ImageFormat.Jpeg)
-                        If Me.ComboBoxB2.SelectedIndex = 3 Then img.Save(outdir, System.Drawing.Imaging.ImageFormat.Png)
-                        If Me.ComboBoxB2.SelectedIndex = 4 Then img.Save(outdir, System.Drawing.Imaging.ImageFormat.Tiff)
+                        If Me.ComboBoxB2.SelectedIndex = 1 Then img.Save(outpath, System.Drawing.Imaging.ImageFormat.Bmp)
+                        If Me.ComboBoxB2.SelectedIndex = 2 Then img.Save(outpath, System.Drawing.Imaging.ImageFormat.Jpeg)
+                        If Me.ComboBoxB2.SelectedIndex = 3 Then img.Save(outpath, System.Drawing.Imaging.ImageFormat.Png)
+                        If Me.ComboBoxB2.SelectedIndex = 4 Then img.Save(outpath, System.Drawing.Imaging.ImageFormat.Tiff)
                         img.Dispose()
                         ct = ct + 1
                     Catch ex As Exception

@@ -6,11 +6,11 @@ Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
     Private Sub DropBoxC1_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles DropBoxC1.DragDrop
-        Dim PathF, FNameX, FnameY As String
+        Dim PathF, FileExt, FileName As String
         Dim NewFilePath As String
         Dim MyFiles As Array
         Dim MyFile As FileInfo
-        Dim png As System.Drawing.Image
+        Dim img As System.Drawing.Image
 
         ' FileDrop data is an array of path strings, and dropped folders appear in it too.
         MyFiles = e.Data.GetData(DataFormats.FileDrop)
@@ -35,20 +35,20 @@ Partial Public Class Form1
                     ' ends the whole handler at the first supported file. Nothing is saved and the
                     ' summary message is never shown.
                     If ComboBoxC2.SelectedIndex = 1 Then
-                        FnameY = System.IO.Path.GetFileNameWithoutExtension(MyFile.FullName)
-                        FNameX = ".bmp"
+                        FileName = System.IO.Path.GetFileNameWithoutExtension(MyFile.FullName)
+                        FileExt = ".bmp"
 
                     ElseIf ComboBoxC2.SelectedIndex = 2 Then
-                        FnameY = System.IO.Path.GetFileNameWithoutExtension(MyFile.FullName)
-                        FNameX = ".jpg"
+                        FileName = System.IO.Path.GetFileNameWithoutExtension(MyFile.FullName)
+                        FileExt = ".jpg"
 
                     ElseIf ComboBoxC2.SelectedIndex = 3 Then
-                        FnameY = System.IO.Path.GetFileNameWithoutExtension(MyFile.FullName)
-                        FNameX = ".png"
+                        FileName = System.IO.Path.GetFileNameWithoutExtension(MyFile.FullName)
+                        FileExt = ".png"
 
                     ElseIf ComboBoxC2.SelectedIndex = 4 Then
-                        FnameY = System.IO.Path.GetFileNameWithoutExtension(MyFile.FullName)
-                        FNameX = ".tif"
+                        FileName = System.IO.Path.GetFileNameWithoutExtension(MyFile.FullName)
+                        FileExt = ".tif"
 
                     Else
                         Exit Sub
@@ -62,15 +62,15 @@ Partial Public Class Form1
                         ' The output name is the original base name with the chosen extension. Two
                         ' dropped files with the same base name go to the same target, and the
                         ' later one is written over the earlier.
-                        NewFilePath = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.Desktop), FnameY + FNameX)
+                        NewFilePath = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.Desktop), FileName + FileExt)
 
                     ElseIf RadioButtonC2b.Checked = True Then
-                        NewFilePath = Path.Combine(ElseBoxC1.Text, FnameY + FNameX)
+                        NewFilePath = Path.Combine(ElseBoxC1.Text, FileName + FileExt)
 
                     ElseIf RadioButtonC2c.Checked = True Then
                         ' The suffix sits between the base name and the extension, so "photo" with
                         ' "_s" and PNG gives "photo_s.png" in the original's folder.
-                        NewFilePath = Path.Combine(PathF, FnameY + SuffixBoxC1.Text + FNameX)
+                        NewFilePath = Path.Combine(PathF, FileName + SuffixBoxC1.Text + FileExt)
 
                     End If
 
@@ -79,10 +79,10 @@ Partial Public Class Form1
                     ' next path.
                     Try
 
-                        ' png is reset for every file so that, when no operation radio button is
+                        ' img is reset for every file so that, when no operation radio button is
                         ' checked, the previous file's result is not saved again. Save on Nothing
                         ' then throws inside the Try and the file is not counted.
-                        png = Nothing
+                        img = Nothing
 
                         ' The original is released before the save, so it can be saved over.
                         Dim original As System.Drawing.Image = System.Drawing.Image.FromFile(MyFile.FullName)
@@ -90,16 +90,16 @@ Partial Public Class Form1
                         If RadioButtonC3a.Checked = True Then
                             ' NumericUpDown values are Decimal. Convert.ToInt32 rounds halves to
                             ' even, so 2.5 becomes 2 and 3.5 becomes 4.
-                            png = SkewH(original, Convert.ToInt32(NumericUpDownC1.Value), InterpolationMode.HighQualityBicubic)
+                            img = SkewH(original, Convert.ToInt32(NumericUpDownC1.Value), InterpolationMode.HighQualityBicubic)
 
                         ElseIf RadioButtonC3b.Checked = True Then
-                            png = SkewV(original, Convert.ToInt32(NumericUpDownC2.Value), InterpolationMode.HighQualityBicubic)
+                            img = SkewV(original, Convert.ToInt32(NumericUpDownC2.Value), InterpolationMode.HighQualityBicubic)
 
                         ElseIf RadioButtonC3c.Checked = True Then
-                            png = FlipH(original, InterpolationMode.HighQualityBicubic)
+                            img = FlipH(original, InterpolationMode.HighQualityBicubic)
 
                         ElseIf RadioButtonC3d.Checked = True Then
-                            png = FlipV(original, InterpolationMode.HighQualityBicubic)
+                            img = FlipV(original, InterpolationMode.HighQualityBicubic)
 
                         End If
                         original.Dispose()
@@ -107,19 +107,19 @@ Partial Public Class Form1
                         ' These branches must match the extension branches above, or the file
                         ' content and its extension will disagree.
                         If ComboBoxC2.SelectedIndex = 1 Then
-                            png.Save(NewFilePath, ImageFormat.Bmp)
+                            img.Save(NewFilePath, ImageFormat.Bmp)
 
                         ElseIf ComboBoxC2.SelectedIndex = 2 Then
-                            png.Save(NewFilePath, ImageFormat.Jpeg)
+                            img.Save(NewFilePath, ImageFormat.Jpeg)
 
                         ElseIf ComboBoxC2.SelectedIndex = 3 Then
-                            png.Save(NewFilePath, ImageFormat.Png)
+                            img.Save(NewFilePath, ImageFormat.Png)
 
                         ElseIf ComboBoxC2.SelectedIndex = 4 Then
-                            png.Save(NewFilePath, ImageFormat.Tiff)
+                            img.Save(NewFilePath, ImageFormat.Tiff)
 
                         End If
-                        png.Dispose()
+                        img.Dispose()
 
                         ' Counted only once Save has returned without an exception.
                         success = success + 1

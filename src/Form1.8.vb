@@ -229,7 +229,7 @@ Partial Public Class Form1
     Private Sub DropBoxD1_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles DropBoxD1.DragDrop
         Dim a As Array
         a = e.Data.GetData(DataFormats.FileDrop)
-        Dim SourceD, SuffixD, FNameD, TargetD As String
+        Dim SourceD, ExtensionD, FNameD, TargetD As String
         Dim Count As Integer = 0
 
         For i As Integer = 0 To a.Length - 1
@@ -243,16 +243,16 @@ Partial Public Class Form1
 
                     If ComboBoxD2.SelectedIndex = 1 Then
                         FNameD = IO.Path.GetFileNameWithoutExtension(fi.FullName)
-                        SuffixD = ".bmp"
+                        ExtensionD = ".bmp"
                     ElseIf ComboBoxD2.SelectedIndex = 2 Then
                         FNameD = IO.Path.GetFileNameWithoutExtension(fi.FullName)
-                        SuffixD = ".jpg"
+                        ExtensionD = ".jpg"
                     ElseIf ComboBoxD2.SelectedIndex = 3 Then
                         FNameD = IO.Path.GetFileNameWithoutExtension(fi.FullName)
-                        SuffixD = ".png"
+                        ExtensionD = ".png"
                     ElseIf ComboBoxD2.SelectedIndex = 4 Then
                         FNameD = IO.Path.GetFileNameWithoutExtension(fi.FullName)
-                        SuffixD = ".tif"
+                        ExtensionD = ".tif"
                     Else
                         ' With no format chosen the whole drop stops here, without the summary
                         ' message.
@@ -263,13 +263,13 @@ Partial Public Class Form1
                     If RadioButtonD2a.Checked = True Then
                         ' The target keeps only the base name, so dropped files with the same base
                         ' name map to the same target path.
-                        TargetD = Path.Combine(System.Environment.GetFolderPath(Environment.SpecialFolder.Desktop), FNameD & SuffixD)
+                        TargetD = Path.Combine(System.Environment.GetFolderPath(Environment.SpecialFolder.Desktop), FNameD & ExtensionD)
                     ElseIf RadioButtonD2b.Checked = True Then
-                        TargetD = Path.Combine(ElseBoxD1.Text, FNameD & SuffixD)
+                        TargetD = Path.Combine(ElseBoxD1.Text, FNameD & ExtensionD)
                     ElseIf RadioButtonD2c.Checked = True Then
                         ' For example, C:\pics\photo.jpg with suffix "_b" and PNG output gives
                         ' C:\pics\photo_b.png.
-                        TargetD = Path.Combine(SourceD, FNameD & SuffixBoxD1.Text & SuffixD)
+                        TargetD = Path.Combine(SourceD, FNameD & SuffixBoxD1.Text & ExtensionD)
                     End If
 
                     Try
@@ -316,14 +316,14 @@ Partial Public Class Form1
             openDialog.Filter =
              "Image Files (bmp, jpg, png, tif)|*.bmp;*.jpg; *.jpeg; *.png; *.tif; *.tiff"
 
-            Dim MyFile02 As String
-            MyFile02 = B02_Read.set002
+            Dim myfold As String
+            myfold = B02_Read.set002
             ' If the folder from B02_Read.set002 does not exist, the dialog starts on the desktop.
-            If Not System.IO.Directory.Exists(MyFile02) Then
+            If Not System.IO.Directory.Exists(myfold) Then
 
                 openDialog.InitialDirectory = System.Environment.GetFolderPath(Environment.SpecialFolder.Desktop)
             Else
-                openDialog.InitialDirectory = MyFile02
+                openDialog.InitialDirectory = myfold
             End If
 
 
