@@ -33,7 +33,7 @@ Partial Public Class Form1
             End If
             ' Reached only when loading and placing succeeded.
             FormPBox1.Text = "1"
-        Catch microerr As FileNotFoundException
+        Catch ex As FileNotFoundException
             MsgBox("An error has occurred reading application's file")
         Catch ex As Exception
             MsgBox("An error has occurred reading application's file")
@@ -251,17 +251,17 @@ Partial Public Class Form1
                     ShowPreview(PictureBoxA1, Emphasize(imgA, TrackBarA1.Value, TrackBarA2.Value, TrackBarA3.Value))
                     Me.Cursor = Cursors.Default
                 End If
-            Catch smallerr As System.IO.FileNotFoundException
+            Catch ex As System.IO.FileNotFoundException
                 MsgBox(AppTitle & " cannot locate the selected file.")
                 LabelA12.Text = ""
-            Catch mediumerr As System.IO.FileLoadException
+            Catch ex As System.IO.FileLoadException
                 MsgBox(AppTitle & " cannot load the selected file.")
                 LabelA12.Text = ""
-            Catch badimage As OutOfMemoryException
+            Catch ex As OutOfMemoryException
                 ' Image.FromFile reports a file that is not a readable image this way.
                 MsgBox(AppTitle & " cannot load the selected file.")
                 LabelA12.Text = ""
-            Catch generror As Exception
+            Catch ex As Exception
                 LabelA12.Text = ""
             Finally
             End Try

@@ -18,12 +18,12 @@ Partial Public Class Form1
 
             Dim OFDbox1 As New OpenFileDialog()
             OFDbox1.Filter = "Image Files (bmp, jpg, png, tif)|*.bmp;*.jpg; *.jpeg; *.png; *.tif; *.tiff"
-            Dim istemp As String = B02_Read.set002
+            Dim myfold As String = B02_Read.set002
             ' Falls back to the Desktop when the stored folder no longer exists.
-            If Not System.IO.Directory.Exists(istemp) Then
+            If Not System.IO.Directory.Exists(myfold) Then
                 OFDbox1.InitialDirectory = System.Environment.GetFolderPath(System.Environment.SpecialFolder.Desktop)
             Else
-                OFDbox1.InitialDirectory = istemp
+                OFDbox1.InitialDirectory = myfold
             End If
             ' The dialog result is not tested. On Cancel, FileName is empty, GetFullPath throws
             ' ArgumentException, and the last Catch only clears the label, so the previous image
@@ -523,8 +523,8 @@ Partial Public Class Form1
                     ' GetInvalidFileNameChars includes the path separators, so a suffix containing
                     ' a backslash or a slash is rejected.
                     Dim invalidCharacters() As Char = System.IO.Path.GetInvalidFileNameChars
-                    Dim firstC As String = SuffixBoxC1.Text
-                    If firstC.IndexOfAny(invalidCharacters) < 0 Then
+                    Dim mySuffix As String = SuffixBoxC1.Text
+                    If mySuffix.IndexOfAny(invalidCharacters) < 0 Then
                         LabelC24.Visible = False
                         LabelC23.Visible = True
                         readyC = True

@@ -241,19 +241,19 @@ Partial Public Class Preferences1
     ''' characters such as Backspace is swallowed by setting Handled, so typing cannot add a sign,
     ''' decimal point or space.
     ''' </summary>
-    Private Sub TextBox1_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles ColorBoxB1.KeyPress
+    Private Sub ColorBoxB1_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles ColorBoxB1.KeyPress
 
         If (e.KeyChar < Chr(48) Or e.KeyChar > Chr(57)) And Not Char.IsControl(e.KeyChar) Then e.Handled = True
 
     End Sub
 
-    Private Sub TextBox2_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles ColorBoxB2.KeyPress
+    Private Sub ColorBoxB2_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles ColorBoxB2.KeyPress
 
         If (e.KeyChar < Chr(48) Or e.KeyChar > Chr(57)) And Not Char.IsControl(e.KeyChar) Then e.Handled = True
 
     End Sub
 
-    Private Sub TextBox3_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles ColorBoxB3.KeyPress
+    Private Sub ColorBoxB3_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles ColorBoxB3.KeyPress
 
         If (e.KeyChar < Chr(48) Or e.KeyChar > Chr(57)) And Not Char.IsControl(e.KeyChar) Then e.Handled = True
 

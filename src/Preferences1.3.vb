@@ -2,13 +2,13 @@ Partial Public Class Preferences1
     Inherits System.Windows.Forms.Form
 
     Private Sub ColorButtonD1_Click(sender As Object, e As EventArgs) Handles ColorButtonD1.Click
-        Dim colorientada As New ColorDialog()
+        Dim myColorDialog As New ColorDialog()
         ' Only OK applies the dialog colour. Cancel leaves the swatch's current BackColor as it
         ' was.
-        If colorientada.ShowDialog() = DialogResult.OK Then
-            ColorBoxD1.BackColor = colorientada.Color
+        If myColorDialog.ShowDialog() = DialogResult.OK Then
+            ColorBoxD1.BackColor = myColorDialog.Color
         End If
-        colorientada.Dispose()
+        myColorDialog.Dispose()
     End Sub
 
     Private Sub TextBoxD1_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TextBoxD1.KeyPress
@@ -344,11 +344,11 @@ Partial Public Class Preferences1
     ''' disagree.
     ''' </summary>
     Private Sub ColorButtonE1_Click(sender As Object, e As EventArgs) Handles ColorButtonE1.Click
-        Dim colorientada As New ColorDialog()
-        If colorientada.ShowDialog() = DialogResult.OK Then
-            ColorBoxE1.BackColor = colorientada.Color
+        Dim myColorDialog As New ColorDialog()
+        If myColorDialog.ShowDialog() = DialogResult.OK Then
+            ColorBoxE1.BackColor = myColorDialog.Color
         End If
-        colorientada.Dispose()
+        myColorDialog.Dispose()
     End Sub
 
     ''' <summary>
