@@ -146,10 +146,9 @@ Partial Public Class Form1
         End If
     End Sub
     Private Sub DropBoxE1_MouseDown(sender As Object, e As MouseEventArgs) Handles DropBoxE1.MouseDown
-        Dim ddd As DragDropEffects
         ' The form itself is the drag data. It carries no FileDrop data, so this box's DragEnter
         ' refuses it.
-        ddd = DoDragDrop(Me, DragDropEffects.Copy)
+        DoDragDrop(Me, DragDropEffects.Copy)
     End Sub
     ''' <summary>
     ''' Each dropped file is watermarked and saved on its own, and a failure on one file does not
@@ -226,9 +225,9 @@ Partial Public Class Form1
                         BrushE = New SolidBrush(Color.FromArgb(TrackBarE1.Value, ColorE))
 
                         If ComboBoxE4.SelectedIndex = 0 Then
-                            FontE = New Font("Microsoft Sans Serif", CSng(SizeE))
+                            FontE = New Font("Microsoft Sans Serif", SizeE)
                         Else
-                            FontE = New Font(ComboBoxE4.Text, CSng(SizeE))
+                            FontE = New Font(ComboBoxE4.Text, SizeE)
                         End If
 
                         ' The original is released before the save, so it can be saved over.

@@ -86,8 +86,8 @@ Partial Public Class Form1
                 Form2.Left = Me.Left + (Me.Width - Form2.Width) / 2
                 Form2.Top = Me.Top
             Else
-                Form2.Left = CType(Form2LBox1.Text, Int32)
-                Form2.Top = CType(Form2TBox1.Text, Int32)
+                Form2.Left = Form2LBox1.Text
+                Form2.Top = Form2TBox1.Text
             End If
             Form2Box1.Text = "1"
 

@@ -242,7 +242,7 @@ Partial Public Class Form1
             Throw New System.NullReferenceException("Error: Source not defined...")
         End If
 
-        Dim B As Bitmap, B_B As Bitmap
+        Dim B As Bitmap
         Dim G As Graphics
         Dim R1 As New Rectangle
 
@@ -250,7 +250,6 @@ Partial Public Class Form1
         R1.Width = Source.Width + (Border * 2)
         R1.Height = Source.Height + (Border * 2)
         B = New Bitmap(R1.Width, R1.Height)
-        B_B = New Bitmap(Source.Width + (Border * 2), Source.Height + TrackBarD1.Value * 2)
         Dim Rect2 As New Rectangle(Border, Border, Source.Width, Source.Height)
         G = Graphics.FromImage(B)
 
@@ -260,7 +259,7 @@ Partial Public Class Form1
         G.Clear(ColorBoxD1.BackColor)
         G.InterpolationMode = Quality
         G.DrawImage(Source, Rect2)
-        G.Dispose() : B_B.Dispose()
+        G.Dispose()
         RectFrame = B
 
     End Function

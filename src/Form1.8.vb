@@ -403,14 +403,13 @@ Partial Public Class Form1
             'Creating variables...
             Dim bmp As New Bitmap(Source)
             Dim graph As Graphics = Graphics.FromImage(bmp)
-            Dim ret_image As New Bitmap(Source.Width, Source.Height)
 
             ' H and V are pixel coordinates in the full-size image, measured to the top-left of
             ' the text.
             graph.DrawString(wText, wFont, wBrush, H, V)
             'Draws the text watermark at the given position...
             graph.InterpolationMode = Quality
-            graph.Dispose() : ret_image.Dispose()
+            graph.Dispose()
             'Returns the created image...
             Return bmp
         End If

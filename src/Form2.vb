@@ -28,8 +28,7 @@ Public Class Form2
     ''' effect.
     ''' </summary>
     Private Sub PictureBox1_MouseDown(sender As Object, e As MouseEventArgs) Handles PictureBox1.MouseDown
-        Dim ddd As DragDropEffects
-        ddd = DoDragDrop(Me, DragDropEffects.Copy)
+        DoDragDrop(Me, DragDropEffects.Copy)
     End Sub
     Private Sub PictureBox1_DragDrop(sender As Object, e As DragEventArgs) Handles PictureBox1.DragDrop
 
