@@ -5,8 +5,6 @@ Imports System.Drawing.Imaging
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-    'Convert3
-
     Private Sub TimerE2_Tick(sender As Object, e As EventArgs) Handles TimerE2.Tick
 
         Dim step1, step2, step3 As Integer
@@ -262,7 +260,7 @@ Partial Public Class Form1
     Private Sub TimerT0_Tick(sender As Object, e As EventArgs) Handles TimerT0.Tick
         'To make sure that entered data in textboxes are integers
 
-        'Calibration
+        'Colors
         Try
             ' Text that is not an integer makes CInt throw. A value outside the track bar's range
             ' makes the assignment throw. Either way the pair is reset to 0.
@@ -284,16 +282,16 @@ Partial Public Class Form1
             TextBoxA3.Text = "0"
         End Try
 
-        'Color
+        'Frame
         Try
             TrackBarD1.Value = CInt(TextBoxD1.Text)
         Catch ex As Exception
-            ' An unreadable colour value resets to 20.
+            ' An unreadable border width resets to 20.
             TextBoxD1.Text = "20"
             TrackBarD1.Value = 20
         End Try
 
-        'Convert 3
+        'Watermark
         Try
             ' Values over 100 are clamped, for example "150" becomes "100", and text that is not a
             ' number resets to 100. Smaller values are not copied to the track bar here.
